@@ -1,0 +1,623 @@
+Imports System.Math
+Imports System.Timers
+Imports System.Windows.Forms.DataVisualization.Charting
+Imports System.Drawing.Color
+Imports System.IO
+Imports System.Text
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+#Region "Chart Rotating"
+
+    Private Sub Chart1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart1.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            ' The angle is the start value plus 0.08 degrees per pixel of drag, e.g. 100 px up
+            ' adds 8. A move past the limits leaves the last angle in place.
+            If d_i + (py - e.Y) * 0.08 > -90 And d_i + (py - e.Y) * 0.08 < 90 Then
+                Chart1.ChartAreas("ChartArea1").Area3DStyle.Inclination = d_i + (py - e.Y) * 0.08
+            End If
+            If d_r + (px - e.X) * 0.08 > -180 And d_r + (px - e.X) * 0.08 < 180 Then
+                Chart1.ChartAreas("ChartArea1").Area3DStyle.Rotation = d_r + (px - e.X) * 0.08
+            End If
+        End If
+    End Sub
+#End Region
+
+#Region "Changed and Linked..."
+
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged, RadioButton3.CheckedChanged
+        If sender.Equals(RadioButton3) Then
+            Chart1.Series(4).Color = Color.White
+            Chart1.Cursor = Cursors.Default
+            Chart1.ChartAreas("ChartArea1").Area3DStyle.Enable3D = False
+        ElseIf sender.Equals(RadioButton4) Then
+            Chart1.Series(4).Color = Color.Gray
+            Chart1.ChartAreas("ChartArea1").Area3DStyle.Enable3D = True
+            ' The cross cursor marks the 3D view, where dragging rotates the chart.
+            Chart1.Cursor = Cursors.Cross
+        End If
+    End Sub
+
+    Private Sub rf1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rf2.CheckedChanged, rf1.CheckedChanged
+        If sender.Equals(rf1) Then
+            Saw.Visible = False
+            squar.Visible = True
+        ElseIf sender.Equals(rf2) Then
+            Saw.Visible = True
+            squar.Visible = False
+        End If
+    End Sub
+
+    Private Sub Form1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+        ' A minimized window leaves both buttons as they were.
+        If WindowState = FormWindowState.Maximized Then
+            Button2.Visible = False
+            Button1.Visible = False
+        ElseIf WindowState = FormWindowState.Normal Then
+            Button2.Visible = True
+            Button1.Visible = True
+        End If
+    End Sub
+#End Region
+
+    Private Sub NUD1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles nudf.KeyDown, NUD1.KeyDown, RadioButton1.KeyDown, Chart1.KeyDown
+        If sender.Equals(NUD1) Then
+            If e.KeyCode = Keys.Enter Then StepDraw_Click(NUD1, EventArgs.Empty)
+        ElseIf sender.Equals(nudf) Then
+            If e.KeyCode = Keys.Enter Then StepDraw_Click(nudf, EventArgs.Empty)
+        End If
+        ' Space toggles play from any of the four handled controls.
+        If e.KeyCode = Keys.Space Then Playbutton_Click(NUD1, EventArgs.Empty)
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tt_Aboat.Click
+        ' ShowDialog on a form that is already shown throws, so the call is skipped then.
+        If Not AboutBox1.Visible Then AboutBox1.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tt_Exit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Me.Activate()
+    End Sub
+
+    Private Sub Playbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayButton.Click
+        ' ipl must start as +1 or -1, since 0 never changes sign. A positive value means paused.
+        ' rd below 4 selects Timerw, otherwise Timerf.
+        ipl = ipl * -1
+        If ipl > 0 Then
+            PlayButton.Image = ImageList1.Images(0)
+            If rd < 4 Then Timerw.Enabled = False Else Timerf.Enabled = False
+        Else
+            If rd < 4 Then Timerw.Enabled = True Else Timerf.Enabled = True
+            PlayButton.Image = ImageList1.Images(1)
+        End If
+    End Sub
+
+
+    Private Sub Button4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayButton.MouseDown
+        ' MouseDown fires before Click, so Playbutton_Click sets the final image after this one.
+        ipl2 = ipl2 * -1
+        If ipl2 < 0 Then PlayButton.Image = ImageList1.Images(2) Else PlayButton.Image = ImageList1.Images(3)
+    End Sub
+
+    Private Sub AddToList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToList.Click
+        Dim i As Integer
+        Label_Empty.Visible = False
+        ' The placeholder is the label text rest() sets, meaning no element is chosen yet.
+        If LabelMatter.Text <> "(ماده)" Then
+            ' Adds NUDJZ1.Value identical rows, in the format Change_Click splits.
+            For i = 1 To NUDJZ1.Value
+                ListBox1.Items.Add(LabelMatter.Text + "  ‎: ‏ ‎" + in1.Text + "‎,‏‎ " + in2.Text + "‎,‏‎ " + in3.Text + "‎,‏‎ " + in4.Text)
+            Next
+        Else
+            MsgBox(".لطفاً یک ماده انتخاب کنید" _
+                   , MsgBoxStyle.Information, "اطلاعات")
+        End If
+        vis(-1)
+        rest()
+        listcount()
+    End Sub
+
+    Private Sub Matters_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Matters.TextChanged, Matters.DropDown
+        Matters.ForeColor = Color.Black
+    End Sub
+
+
+#Region "Draw Type"
+    Private Sub DrawWavesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrawWavesToolStripMenuItem.Click
+        DrawWavesToolStripMenuItem.Checked = True
+        JonzMatrixToolStripMenuItem.Checked = False
+        Panel4.Visible = False
+    End Sub
+
+    Private Sub JonzMatrixToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JonzMatrixToolStripMenuItem.Click, Jonse2ToolStripMenuItem1.Click
+        JonzMatrixToolStripMenuItem.Checked = True
+        DrawWavesToolStripMenuItem.Checked = False
+        Panel4.Visible = True
+        ' This goes through Playbutton_Click so ipl and the button image stay in step with the
+        ' stopped timer.
+        If Timerw.Enabled Or TimerF.Enabled Then Playbutton_Click(JonzMatrixToolStripMenuItem, EventArgs.Empty)
+    End Sub
+#End Region
+
+    Private Sub Matters_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Matters.SelectedIndexChanged
+        LabelMatter.Text = Matters.SelectedItem
+        vis(Matters.SelectedIndex)
+        ' The fixed entries are assigned after vis so they override whatever the radio handlers
+        ' wrote.
+        Select Case Matters.SelectedIndex
+            Case 0
+                in1.Text = "1"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "0"
+            Case 1
+                in1.Text = "1"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "i"
+            Case 2
+                in1.Text = "1"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "-1"
+            Case 3
+                in1.Text = "exp(0i)"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "exp(0i)‎"
+            Case 4
+                in1.Text = "1"
+                in2.Text = "-i"
+                in3.Text = "i"
+                in4.Text = "1"
+        End Select
+    End Sub
+
+    Private Function rest()
+        Matters.Text = "یک ماده انتخاب کنید"
+        LabelMatter.Text = "(ماده)"
+        Matters.ForeColor = Color.DimGray
+        NUDJZ1.Value = 1
+        in1.Text = "1"
+        in2.Text = "0"
+        in3.Text = "0"
+        in4.Text = "1"
+    End Function
+
+    ''' <summary>
+    ''' All groups are reset first, then only the group for index a is enabled. -1 and 2 enable
+    ''' none. Resetting the radios and phases fires handlers that may rewrite in1..in4, so callers
+    ''' set fixed entries afterwards.
+    ''' </summary>
+    Private Function vis(ByVal a As Integer)
+        LW.Enabled = False
+        L4W.Enabled = False
+        CW.Enabled = False
+        Sighn45.Enabled = False
+        PhaseBox.Enabled = False
+        OFOGHI.Checked = True
+        TOFOGHI.Checked = True
+        Rast.Checked = True
+        pl.Checked = True
+        PhaseX.Value = 0
+        PhaseY.Value = 0
+        Select Case a
+            Case 0
+                LW.Enabled = True
+            Case 1
+                L4W.Enabled = True
+            Case 3
+                PhaseBox.Enabled = True
+            Case 4
+                CW.Enabled = True
+        End Select
+    End Function
+
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        up.Enabled = True
+        Down.Enabled = True
+        Topl.Enabled = True
+        Bottoml.Enabled = True
+        Change.Enabled = True
+        ClaerList.Enabled = True
+        listcount()
+    End Sub
+
+    Private Sub Change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Change.Click
+        Dim gar(4) As String
+        Dim garsh As String
+        Dim garsh2 As String
+        Dim gar2(2) As String
+        Dim i As Integer
+        ' apl flips sign on every press: one press loads the selected row for editing and locks
+        ' the list, the next writes the edit back. apl must be non-zero or it never changes.
+        apl = apl * -1
+        i = 0
+
+        If apl > 0 Then
+            Change.Text = "تغییر"
+            ListBox1.Enabled = True
+            AddToList.Enabled = True
+            Dim j As Integer
+            Dim k As Integer
+            If NUDJZ1.Value > 1 Then
+                For j = 1 To NUDJZ1.Value - 1
+                    ListBox1.Items.Add(" a ")
+                Next
+                For k = ListBox1.Items.Count - 1 To ListBox1.SelectedIndex + NUDJZ1.Value Step -1
+                    ListBox1.Items.Item(k) = ListBox1.Items.Item(k - NUDJZ1.Value)
+                Next
+                listcount()
+            End If
+
+            For j = 1 To NUDJZ1.Value
+                ListBox1.Items.Item((ListBox1.SelectedIndex) - 1 + j) = LabelMatter.Text + "  ‎: ‏ ‎" + in1.Text + "‎,‏‎ " + in2.Text + "‎,‏‎ " + in3.Text + "‎,‏‎ " + in4.Text
+            Next
+            rest()
+        Else
+            Change.Text = "اعمال"
+            Matters.Text = "تغییر ماده"
+            Matters.ForeColor = Color.DimGray
+            ListBox1.Enabled = False
+            AddToList.Enabled = False
+            If ListBox1.SelectedIndex = -1 Then ListBox1.SelectedIndex = 0
+            garsh = ListBox1.SelectedItem
+            ' The separators must match those written by AddToList_Click and this method exactly,
+            ' invisible marks included, or gar2(1) does not exist.
+            gar2 = Split(garsh, "  ‎: ‏ ‎")
+            ' Setting the label fires LabelMatter_TextChanged, then vis, whose radio resets
+            ' rewrite in1..in4. The stored values are assigned after it so they win.
+            LabelMatter.Text = gar2(0).TrimEnd(" "c)
+            gar = Split(gar2(1), "‎,‏‎ ")
+            in1.Text = gar(0)
+            in2.Text = gar(1)
+            in3.Text = gar(2)
+            in4.Text = gar(3)
+            ' The option radios are rebuilt from the stored entries. For type 1, in1 & in2 of
+            ' "1-1" means 45 degrees with the minus sign.
+            Select Case LabelMatter.Text(0)
+                Case "1"
+                    garsh2 = in1.Text + in2.Text
+                    Select Case garsh2
+                        Case "10"
+                            OFOGHI.Checked = True
+                        Case "00"
+                            GHAEM.Checked = True
+                        Case "11"
+                            R45.Checked = True
+                            pl.Checked = True
+                        Case "1-1"
+                            R45.Checked = True
+                            mn.Checked = True
+                    End Select
+                Case "2"
+                    garsh2 = in1.Text + in4.Text + in2.Text
+                    Select Case garsh2
+                        Case "1i0"
+                            TOFOGHI.Checked = True
+                        Case "1-i0"
+                            TGHAEM.Checked = True
+                        Case "11i"
+                            T45.Checked = True
+                            pl.Checked = True
+                        Case "11-i"
+                            T45.Checked = True
+                            mn.Checked = True
+                    End Select
+                Case "4"
+                    Dim garsh3 As String
+                    ' Val reads only the leading number, so a character left after the two removed
+                    ' ones is ignored. Example: "exp(0.7854i)" gives 0.7854 rad, which is 45
+                    ' degrees.
+                    garsh3 = Split(gar(0), "exp(")(1)
+                    garsh = Math.Round((Val(garsh3.Remove(garsh3.Length - 2, 2)) * 180 / PI), 2)
+                    PhaseX.Value = garsh
+                    garsh3 = Split(gar(3), "exp(")(1)
+                    garsh = Math.Round((Val(garsh3.Remove(garsh3.Length - 2, 2)) * 180 / PI), 2)
+                    PhaseY.Value = garsh
+                Case "5"
+                    garsh2 = in1.Text + in2.Text
+                    Select Case garsh2
+                        Case "1-i"
+                            Rast.Checked = True
+                        Case "1i"
+                            Chap.Checked = True
+                    End Select
+            End Select
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Parses one matrix entry as either exp(phi i) or a real/imaginary pair; st must be non-empty,
+    ''' since st(0) is read first. On a failed parse it sets rais_Err to 1, turns pli1 or pli2 red
+    ''' and returns 0+0i.
+    ''' </summary>
+    Function stToCmplRX(ByVal st As String) As Complex
+        Dim phi As Double
+        Dim res As New Complex(0, 0)
+
+        If st(0) = "e" Or st(0) = "E" Then
+            Dim exp_reg = New System.Text.RegularExpressions.Regex( _
+                "(?:[e|E]{1}[x|X]{1}[p|P]{1}\([ ]*(?<phi>[+-]*[\d]*[.]?[\d]*(?:[e|E]?[+|-]?[\d]+)?)i[ ]*\)){1}", RegularExpressions.RegexOptions.IgnoreCase)
+
+            ' Regex.Split keeps captured groups, so exp(1) holds the phi text. Example:
+            ' "exp(0.7854i)" gives phi 0.7854, so the result is about 0.7071+0.7071i.
+            Dim exp() = exp_reg.Split(st)
+            If exp.Length > 1 Then
+
+                ' A bare sign or no digits means a phase of one radian, so "exp(-i)" is read as
+                ' phi = -1.
+                Select Case exp(1)
+                    Case ""
+                        exp(1) = "1"
+                    Case "+"
+                        exp(1) = "1"
+                    Case "-"
+                        exp(1) = "-1"
+                End Select
+
+                phi = Val(exp(1))
+                Dim x1 = Cos(phi), y1 = Sin(phi)
+                res.real = x1
+                res.image = y1
+            Else
+                rais_Err = 1
+                If st = pli1.Text Then
+                    pli1.ForeColor = Color.Red
+                Else
+                    pli2.ForeColor = Color.Red
+                End If
+
+            End If
+        Else
+            Dim garsh As String
+            Dim real_img_reg As New System.Text.RegularExpressions.Regex( _
+       "^(?:(?<real_part>[ ]*[+|-]?[ ]*[\d]*[.]?[\d]*(?:[e|E]?[+|-]?[\d]+)?\b(?!i)\b)?(?<imag_part>[ ]*[+|-]?[ ]*[\d]*[.]?[\d]*(?:[\d][e|E]?[+|-]?[\d]+)?i)?$)", RegularExpressions.RegexOptions.IgnoreCase)
+            ' On a match, x(1) is the real group and x(2) the imaginary group. Example: "3-2i"
+            ' gives real 3 and imaginary -2. No match leaves a single piece, which is the error
+            ' branch.
+            Dim x() = real_img_reg.Split(st)
+            If x.Length > 2 Then
+                ' A real group ending in a sign, a dot or i holds the start of an imaginary
+                ' number. Joining it to x(2) and dropping the final i reads the whole text as a
+                ' pure imaginary value.
+                If (x(1).EndsWith("-") Or x(1).EndsWith("+") Or x(1).EndsWith(".") Or x(1).EndsWith("i")) Then
+                    garsh = x(1) + x(2)
+                    res.real = 0
+                    res.image = Val(garsh.Substring(0, garsh.Length - 1))
+                    ' Val cannot read a lone i, so "i", "+i" and "-i" become 1, +1 and -1.
+                    If x(1) = "i" Or x(1) = "+i" Or x(1) = "-i" Then res.image = Val(x(1).Replace("i", "1"))
+                    Return res
+                End If
+                res.real = Val(x(1))
+                If x(2) <> "" Then res.image = Val(x(2).Substring(0, x(2).Length - 1))
+                If x(2) = "i" Or x(2) = "+i" Or x(2) = "-i" Then res.image = Val(x(2).Replace("i", "1"))
+            Else
+                rais_Err = 1
+                If st = pli1.Text Then
+                    pli1.ForeColor = Color.Red
+                Else
+                    pli2.ForeColor = Color.Red
+                End If
+
+            End If
+        End If
+        Return res
+    End Function
+
+    ''' <summary>
+    ''' mtx1 is a 2x2 matrix in row order (0 1 / 2 3) times the column vector mtx2. Example:
+    ''' {1,0,0,i} applied to {a,b} gives {a, i*b}.
+    ''' </summary>
+    Private Function mulMtrxV(ByVal mtx1 As Object, ByVal mtx2 As Object)
+        Dim zero As New Complex(0, 0)
+        Return {mtx1(0) * mtx2(0) + mtx1(1) * mtx2(1),
+                mtx1(2) * mtx2(0) + mtx1(3) * mtx2(1)}
+    End Function
+
+    ''' <summary>
+    ''' Returns False if any entry equals zero. An empty list gives True.
+    ''' </summary>
+    Private Function all(ByVal ParamArray mtx() As Object) As Boolean
+        Dim zero As New Complex(0, 0)
+        For i = 0 To mtx.Length - 1
+            If mtx(i) = zero Then
+                Return False
+            End If
+        Next
+        Return True
+    End Function
+    ''' <summary>
+    ''' Returns True only when every entry is zero. An empty list gives True.
+    ''' </summary>
+    Private Function alln(ByVal ParamArray mtx() As Complex) As Boolean
+        Dim zero As New Complex(0, 0)
+        For i = 0 To mtx.Length - 1
+            If mtx(i) <> zero Then
+                Return False
+            End If
+        Next
+        Return True
+    End Function
+
+
+    Private Sub ClaerList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClaerList.Click
+        Dim ind As Integer
+        ' A pending edit is applied first so the list is re-enabled before rows change.
+        If Change.Text = "اعمال" Then Change_Click(ClaerList, EventArgs.Empty)
+        ' With no selection, the first row is the one removed.
+        If ListBox1.SelectedIndex > 0 Then ind = ListBox1.SelectedIndex Else ind = 0
+        If SelectedDelete.Checked Then
+            ListBox1.Items.RemoveAt(ind)
+            If ListBox1.Items.Count > 0 Then
+                ' The row before the removed one gets selected. Removing row 0 selects the new row
+                ' 0.
+                If ind <= 0 Then ind = 1
+                ListBox1.SelectedIndex = ind - 1
+            End If
+            If ListBox1.Items.Count = 0 Then
+                Label_Empty.Visible = True
+                ClaerList.Enabled = False
+                Change.Enabled = False
+                up.Enabled = False
+                Down.Enabled = False
+                Topl.Enabled = False
+                Bottoml.Enabled = False
+            End If
+        ElseIf AllDelete.Checked Then
+            ListBox1.Items.Clear()
+            Label_Empty.Visible = True
+            ClaerList.Enabled = False
+            Change.Enabled = False
+            up.Enabled = False
+            Down.Enabled = False
+            Topl.Enabled = False
+            Bottoml.Enabled = False
+        End If
+        listcount()
+    End Sub
+
+
+    Private Sub up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up.Click, Down.Click
+        Dim ind As Integer
+        Dim vl As Integer
+        Dim ds As String
+        ind = ListBox1.SelectedIndex
+        vl = ListBox1.Items.Count - 1
+        ' With no selection the first row is moved. At either end the move does nothing.
+        If ind = -1 Then ind = 0
+        If sender.Equals(up) And ind > 0 Then
+            ds = ListBox1.Items.Item(ind)
+
+            ListBox1.Items.Item(ind) = ListBox1.Items.Item(ind - 1)
+            ListBox1.Items.Item(ind - 1) = ds
+            ListBox1.SelectedIndex = ind - 1
+        ElseIf sender.Equals(Down) And ind < vl Then
+            ds = ListBox1.Items.Item(ind)
+            ListBox1.Items.Item(ind) = ListBox1.Items.Item(ind + 1)
+            ListBox1.Items.Item(ind + 1) = ds
+            ListBox1.SelectedIndex = ind + 1
+        End If
+    End Sub
+
+    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
+        Dim dr As String
+        ' The path is resolved against the current working directory, which may differ from the
+        ' program folder.
+        dr = Path.GetFullPath("Waves_Help.PDF")
+        Process.Start(dr)
+    End Sub
+    Private Sub AbautToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        If AboutBox1.Visible = False Then AboutBox1.ShowDialog()
+    End Sub
+
+    Private Function listcount()
+        Labelcount.Text = "تعداد موارد لیست‎:‏ " & ListBox1.Items.Count
+        ' Shows a 1-based index, so no selection shows 0.
+        LabelIndex.Text = "اندیس انتخاب‌شده‎:‏ " & (ListBox1.SelectedIndex + 1)
+    End Function
+
+
+    Private Sub LW_BindingContextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LW.BindingContextChanged, R45.CheckedChanged, GHAEM.CheckedChanged, OFOGHI.CheckedChanged, mn.CheckedChanged, pl.CheckedChanged
+        ' pl and mn are shared with L4W_Enter, so each handler acts only for its own type digit.
+        If Val(LabelMatter.Text(0)) = 1 Then
+            If OFOGHI.Checked Then
+                Sighn45.Enabled = False
+                in1.Text = "1"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "0"
+            ElseIf GHAEM.Checked Then
+                Sighn45.Enabled = False
+                in1.Text = "0"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "1"
+
+            ElseIf R45.Checked Then
+                Sighn45.Enabled = True
+                If pl.Checked Then
+                    in1.Text = "1"
+                    in2.Text = "1"
+                    in3.Text = "1"
+                    in4.Text = "1"
+                ElseIf mn.Checked Then
+                    in1.Text = "1"
+                    in2.Text = "-1"
+                    in3.Text = "-1"
+                    in4.Text = "1"
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub CW_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chap.CheckedChanged, R45.CheckedChanged, CW.Enter, Rast.CheckedChanged
+        If Rast.Checked Then
+            in1.Text = "1"
+            in2.Text = "-i"
+            in3.Text = "i"
+            in4.Text = "1"
+        ElseIf Chap.Checked Then
+            in1.Text = "1"
+            in2.Text = "i"
+            in3.Text = "-i"
+            in4.Text = "1"
+        End If
+    End Sub
+
+    Private Sub L4W_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles L4W.Enter, L4W.BindingContextChanged, T45.CheckedChanged, TGHAEM.CheckedChanged, TOFOGHI.CheckedChanged, mn.CheckedChanged, pl.CheckedChanged
+        If Val(LabelMatter.Text(0)) = 2 Then
+            If TOFOGHI.Checked Then
+                Sighn45.Enabled = False
+                in1.Text = "1"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "i"
+            ElseIf TGHAEM.Checked Then
+                Sighn45.Enabled = False
+                in1.Text = "1"
+                in2.Text = "0"
+                in3.Text = "0"
+                in4.Text = "-i"
+            ElseIf T45.Checked Then
+                Sighn45.Enabled = True
+                If pl.Checked Then
+                    in1.Text = "1"
+                    in2.Text = "i"
+                    in3.Text = "i"
+                    in4.Text = "1"
+                ElseIf mn.Checked Then
+                    in1.Text = "1"
+                    in2.Text = "-i"
+                    in3.Text = "-i"
+                    in4.Text = "1"
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub Phase_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PhaseX.ValueChanged, PhaseY.ValueChanged
+        Dim garsh As Object
+        ' Degrees become radians rounded to four places, e.g. 45 becomes 0.7854.
+        garsh = Math.Round(((sender.Value) * PI / 180), 4)
+        If sender.Equals(PhaseX) Then
+            ' A "/" decimal separator is turned into "." because Val and the exp pattern read only
+            ' ".".
+            in1.Text = String.Format("exp({0}i)", garsh).Replace("/", ".")
+        ElseIf sender.Equals(PhaseY) Then
+            in4.Text = String.Format("exp({0}i)‎", garsh).Replace("/", ".")
+        End If
+    End Sub
+
+    Private Sub LabelMatter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelMatter.TextChanged
+        ' The first character of the label is the element type, 1 to 5. The placeholder starts
+        ' with "(", which Val reads as 0, so vis(-1) disables every group.
+        vis(Val(LabelMatter.Text(0)) - 1)
+    End Sub
+
+End Class

@@ -58,7 +58,7 @@ Partial Public Class MainForm
             Timerw_Tick(StepDraw, System.EventArgs.Empty)
         End If
     End Sub
-    Private Sub Timerw_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerw.Tick
+    Private Sub Timerw_Tick(ByVal sender As System.Object, ByVal ev As System.EventArgs) Handles Timerw.Tick
         Chart1.Series(0).Points.Clear()
         Chart1.Series(1).Points.Clear()
         Chart1.Series(2).Points.Clear()

@@ -134,7 +134,7 @@ Partial Public Class MainForm
         ' if1 starts at 1, so each toggle flips the sign of pulse 2 and inverts it.
         if1 = -1 * if1
     End Sub
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button1.Click
         Dim w As Integer = Me.Size.Height
         Dim thep As New Point
         Dim sign As Integer
@@ -185,7 +185,7 @@ Partial Public Class MainForm
         End If
     End Sub
 #End Region
-    Private Sub RB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB1.CheckedChanged, RadioButton1.CheckedChanged, Rb2.CheckedChanged, RadioButton2.CheckedChanged
+    Private Sub RB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB1.CheckedChanged, RadioButton1.CheckedChanged, Rb2.CheckedChanged, RadioButton2.CheckedChanged, GroupBox1.Enter
         ' The Checked state is not tested, so a button that is being unchecked also runs its own
         ' branch. TrackBar1 resets to a default step for each mode.
         If sender.Equals(RB1) Then

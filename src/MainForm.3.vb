@@ -80,7 +80,7 @@ Partial Public Class MainForm
         Me.Close()
     End Sub
 
-    Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NotifyIcon1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseClick
         Me.Activate()
     End Sub
 

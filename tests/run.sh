@@ -8,7 +8,7 @@ fi
 dotnet build tests/Waves.Tests.vbproj -nologo -v q || exit 1
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 out=$(mktemp)
-xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
   tests/bin/Debug/net48/Waves.Tests.dll -parallel none -noappdomain 2>&1 | tee "$out"
 rc=${PIPESTATUS[0]}
 line=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$out" | tail -n 1)

@@ -446,6 +446,81 @@ Partial Public Class MainForm
     End Function
 
 
+    ''' <summary>
+    ''' The light meets the rows of ListBox1 from row 0 down, so the total matrix is
+    ''' M(last row) x ... x M(row 0). An empty or unreadable input light stops the calculation.
+    ''' </summary>
+    Private Sub Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculate.Click
+        Dim zero As New Complex(0, 0), one As New Complex(1, 0)
+        Dim light() As Complex = {zero, zero}
+        rais_Err = 0
+        If pli1.Text = "" Then rais_Err = 1 : pli1.ForeColor = Color.Red
+        If pli2.Text = "" Then rais_Err = 1 : pli2.ForeColor = Color.Red
+        If rais_Err = 0 Then light = {stToCmplRX(pli1.Text), stToCmplRX(pli2.Text)}
+        If rais_Err = 1 Then
+            MsgBox(".نور ورودی را درست وارد کنید", MsgBoxStyle.Exclamation, "خطا")
+            Exit Sub
+        End If
+        Dim m() As Complex = {one, zero, zero, one}
+        For Each row As String In ListBox1.Items
+            ' Each row is split as Change_Click splits it.
+            Dim gar() As String = Split(Split(row, "  ‎: ‏ ‎")(1), "‎,‏‎ ")
+            Dim el() As Complex = {stToCmplRX(gar(0)), stToCmplRX(gar(1)), stToCmplRX(gar(2)), stToCmplRX(gar(3))}
+            Dim col1 = mulMtrxV(el, {m(0), m(2)}), col2 = mulMtrxV(el, {m(1), m(3)})
+            m = {col1(0), col2(0), col1(1), col2(1)}
+        Next
+        ' The eigenvalues are the roots of x^2 - trace*x + det. With both off-diagonal entries zero
+        ' they are the diagonal entries, and the unit vectors are the eigenvectors.
+        Dim v1() As Complex = {one, zero}, v2() As Complex = {zero, one}
+        If alln(m(1), m(2)) Then
+            lam1 = m(0) : lam2 = m(3)
+        Else
+            Dim trace As Complex = m(0) + m(3), two As New Complex(2, 0)
+            Dim root As Complex = (trace * trace - New Complex(4, 0) * (m(0) * m(3) - m(1) * m(2))).sqrt()
+            lam1 = (trace + root) / two
+            lam2 = (trace - root) / two
+            If all(m(1)) Then
+                v1 = {m(1), lam1 - m(0)} : v2 = {m(1), lam2 - m(0)}
+            Else
+                v1 = {lam1 - m(3), m(2)} : v2 = {lam2 - m(3), m(2)}
+            End If
+        End If
+        Dim outLight = mulMtrxV(m, light)
+        Dim values() As Complex = {m(0), m(1), m(2), m(3), outLight(0), outLight(1), lam1, lam2, v1(0), v1(1), v2(0), v2(1)}
+        For i = 0 To values.Length - 1
+            results()(i).Tag = values(i)
+        Next
+        showResults()
+    End Sub
+
+    ''' <summary>
+    ''' The boxes and labels that show results, in the order Calculate_Click fills them. Each keeps
+    ''' its value in Tag, so that a new precision can show it again.
+    ''' </summary>
+    Private Function results() As Control()
+        Return {TM1, TM2, TM3, TM4, ot1, ot2, lam1_val, lam2_val, otl11, otl12, otl21, otl22}
+    End Function
+
+    Private Sub showResults()
+        For Each box As Control In results()
+            If TypeOf box.Tag Is Complex Then box.Text = box.Tag.display(delicacy)
+        Next
+    End Sub
+
+    Private Sub ComBoxPrisicon_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComBoxPrisicon.TextChanged, ComBoxPrisicon.Click
+        ' The box then shows the choice as at start, which is not one of the items, so it is not
+        ' read back as a new choice.
+        If Not ComBoxPrisicon.Items.Contains(ComBoxPrisicon.Text) Then Exit Sub
+        delicacy = Val(ComBoxPrisicon.Text)
+        ComBoxPrisicon.Text = "دقت=" & ChrW(&H6F0 + delicacy)
+        showResults()
+    End Sub
+
+    Private Sub TM1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TM1.Click, TM2.Click, TM3.Click, TM4.Click, ot1.Click, ot2.Click, otl11.MouseClick, otl12.Click, otl21.Click, otl22.Click
+        ' The whole value is selected, ready to copy.
+        sender.SelectAll()
+    End Sub
+
     Private Sub ClaerList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClaerList.Click
         Dim ind As Integer
         ' A pending edit is applied first so the list is re-enabled before rows change.
@@ -557,6 +632,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub CW_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Chap.CheckedChanged, R45.CheckedChanged, CW.Enter, Rast.CheckedChanged
+        If Val(LabelMatter.Text(0)) <> 5 Then Exit Sub
         If Rast.Checked Then
             in1.Text = "1"
             in2.Text = "-i"

@@ -11,6 +11,12 @@ Module Ui
         Return form
     End Function
 
+    Function StartJones() As MainForm
+        Dim form As MainForm = Start()
+        form.JonzMatrixToolStripMenuItem.PerformClick()
+        Return form
+    End Function
+
     ' Answers the next modal window (a message box or a file dialog) with its accept or cancel
     ' button, as a user would, and says whether one came.
     Function Answer(ByVal accept As Boolean) As Func(Of Boolean)

@@ -1,0 +1,118 @@
+Public Class JonesTests
+    Private Shared Function Entries(ByVal form As MainForm) As String
+        Return String.Join(" ", form.in1.Text, form.in2.Text, form.in3.Text, form.in4.Text)
+    End Function
+
+    ' Chooses an element, sets one of its options and adds it to the list.
+    Private Shared Sub Add(ByVal form As MainForm, ByVal element As Integer, Optional ByVal options As RadioButton = Nothing)
+        ' Picking the item already selected in the list raises the event as well.
+        If form.Matters.SelectedIndex = element Then Ui.Raise(form.Matters, "OnSelectedIndexChanged", EventArgs.Empty)
+        form.Matters.SelectedIndex = element
+        If options IsNot Nothing Then options.Checked = True
+        form.AddToList.PerformClick()
+    End Sub
+
+    Private Shared Function Shown(ByVal ParamArray boxes() As Control) As String
+        Return String.Join(" ", boxes.Select(Function(b) b.Text))
+    End Function
+
+    Private Shared Sub Calculate(ByVal form As MainForm, ByVal x As String, ByVal y As String)
+        form.pli1.Text = x
+        form.pli2.Text = y
+        form.Calculate.PerformClick()
+    End Sub
+
+    <Fact>
+    Sub CalculateGivesTheTotalMatrixOutputAndEigenvectors()
+        Using form As MainForm = Ui.StartJones()
+            Add(form, 1, form.T45)
+            Add(form, 0)
+            Calculate(form, "1", "1")
+            Assert.Equal("1 i 0 0", Shown(form.TM1, form.TM2, form.TM3, form.TM4))
+            Assert.Equal("1+i 0", Shown(form.ot1, form.ot2))
+            Assert.Equal("1 0", Shown(form.lam1_val, form.lam2_val))
+            Assert.Equal("i 0 i -1", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub EigenvectorsFollowTheNonZeroEntries()
+        Using form As MainForm = Ui.StartJones()
+            ' The polariser first: the upper right entry is zero, so the lower left one is used.
+            Add(form, 0)
+            Add(form, 1, form.T45)
+            Calculate(form, "1", "1")
+            Assert.Equal("1 0 i 0", Shown(form.TM1, form.TM2, form.TM3, form.TM4))
+            Assert.Equal("1 i", Shown(form.ot1, form.ot2))
+            Assert.Equal("1 i 0 i", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
+            ' A quarter-wave plate alone is diagonal: eigenvalues 1 and i, unit eigenvectors.
+            form.AllDelete.Checked = True
+            form.ListBox1.SelectedIndex = 0
+            form.ClaerList.PerformClick()
+            Add(form, 1)
+            Calculate(form, "1", "1")
+            Assert.Equal("1 i", Shown(form.lam1_val, form.lam2_val))
+            Assert.Equal("1 0 0 1", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
+            ' Horizontal then vertical polariser lets nothing through.
+            form.ListBox1.SelectedIndex = 0
+            form.ClaerList.PerformClick()
+            Add(form, 0)
+            Add(form, 0, form.GHAEM)
+            Calculate(form, "1", "1")
+            Assert.Equal("0 0 0 0 0 0", Shown(form.TM1, form.TM2, form.TM3, form.TM4, form.ot1, form.ot2))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub AnUnreadableOrEmptyLightIsMarkedAndNothingIsComputed()
+        Using form As MainForm = Ui.StartJones()
+            Add(form, 0)
+            Dim answered = Ui.Answer(True)
+            Calculate(form, "abc", "1")
+            Assert.True(answered())
+            Assert.Equal(Color.Red, form.pli1.ForeColor)
+            Assert.Equal("", form.TM1.Text)
+            answered = Ui.Answer(True)
+            Calculate(form, "1", "")
+            Assert.True(answered())
+            Assert.Equal(Color.Red, form.pli2.ForeColor)
+            Assert.Equal("", form.ot1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub ANewPrecisionChangesTheDigitsShown()
+        Using form As MainForm = Ui.StartJones()
+            form.Matters.SelectedIndex = 3
+            form.PhaseX.Value = 45
+            form.AddToList.PerformClick()
+            Calculate(form, "1", "0")
+            Assert.Equal("0.71+0.71i", form.TM1.Text)
+            form.ComBoxPrisicon.Text = "3"
+            Assert.Equal("دقت=۳", form.ComBoxPrisicon.Text)
+            Assert.Equal("0.707+0.707i", form.TM1.Text)
+            Assert.Equal("0.707+0.707i", form.ot1.Text)
+            form.TM1.Focus()
+            Ui.Raise(form.TM1, "OnClick", EventArgs.Empty)
+            Assert.Equal(form.TM1.Text, form.TM1.SelectedText)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub LinearPolariserAtFortyFiveDegreesKeepsItsMatrix()
+        Using form As MainForm = Ui.StartJones()
+            form.Matters.SelectedIndex = 0
+            form.R45.Checked = True
+            Assert.Equal("1 1 1 1", Entries(form))
+            form.mn.Checked = True
+            Assert.Equal("1 -1 -1 1", Entries(form))
+            form.AddToList.PerformClick()
+            form.ListBox1.SelectedIndex = 0
+            form.Change.PerformClick()
+            Assert.Equal("1 -1 -1 1", Entries(form))
+            Assert.True(form.mn.Checked)
+            form.Change.PerformClick()
+            Assert.EndsWith("1" & ChrW(&H200E) & "," & ChrW(&H200F) & ChrW(&H200E) & " -1" & ChrW(&H200E) & "," & ChrW(&H200F) & ChrW(&H200E) & " -1" & ChrW(&H200E) & "," & ChrW(&H200F) & ChrW(&H200E) & " 1", form.ListBox1.Items(0))
+        End Using
+    End Sub
+End Class

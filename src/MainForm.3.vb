@@ -122,8 +122,61 @@ Partial Public Class MainForm
         listcount()
     End Sub
 
-    Private Sub Matters_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Matters.TextChanged, Matters.DropDown
-        Matters.ForeColor = Color.Black
+    Private Sub Matters_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Matters.TextChanged, Matters.DropDown, Lights.TextChanged, Lights.DropDown
+        sender.ForeColor = Color.Black
+    End Sub
+
+    Private Sub Lights_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lights.Enter, Matters.Enter
+        sender.DroppedDown = True
+    End Sub
+
+    Private Sub Lights_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lights.SelectedIndexChanged
+        ' The three built-in lights come first; an added light holds its vector in its entry, in
+        ' the form of a ListBox1 row.
+        Select Case Lights.SelectedIndex
+            Case 0
+                pli1.Text = "1" : pli2.Text = "0"
+            Case 1
+                pli1.Text = "1" : pli2.Text = "i"
+            Case 2
+                pli1.Text = "2" : pli2.Text = "i"
+            Case Is > 2
+                Dim gar() As String = Split(Split(Lights.SelectedItem, "  ‎: ‏ ‎")(1), "‎,‏‎ ")
+                pli1.Text = gar(0)
+                pli2.Text = gar(1)
+        End Select
+    End Sub
+
+    Private Sub addTlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addTlight.Click
+        ' tt numbers the added lights, so that no number is given twice after a removal.
+        Lights.Items.Add(tt & ") نور  ‎: ‏ ‎" & pli1.Text & "‎,‏‎ " & pli2.Text)
+        tt += 1
+        saveLights()
+    End Sub
+
+    Private Sub removFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removFlight.Click
+        If Lights.SelectedIndex > 2 Then
+            Lights.Items.RemoveAt(Lights.SelectedIndex)
+            saveLights()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes Lights.datW as Form1_Load reads it: tt, then one line per added light.
+    ''' </summary>
+    Private Sub saveLights()
+        FileOpen(1, "Lights.datW", OpenMode.Output)
+        PrintLine(1, CStr(tt))
+        For i = 3 To Lights.Items.Count - 1
+            PrintLine(1, Lights.Items(i))
+        Next
+        FileClose(1)
+    End Sub
+
+    Private Sub pli1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles pli1.TextChanged, pli2.TextChanged, PnlInpt.Enter
+        ' The red mark of an unreadable light goes once the light is edited.
+        pli1.ForeColor = Color.Black
+        pli2.ForeColor = Color.Black
     End Sub
 
 

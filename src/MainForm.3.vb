@@ -611,7 +611,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up.Click, Down.Click
+    Private Sub up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up.Click, Down.Click, Topl.Click, Bottoml.Click
         Dim ind As Integer
         Dim vl As Integer
         Dim ds As String
@@ -630,7 +630,57 @@ Partial Public Class MainForm
             ListBox1.Items.Item(ind) = ListBox1.Items.Item(ind + 1)
             ListBox1.Items.Item(ind + 1) = ds
             ListBox1.SelectedIndex = ind + 1
+        ElseIf sender.Equals(Topl) And ind > 0 Then
+            ds = ListBox1.Items.Item(ind)
+            ListBox1.Items.RemoveAt(ind)
+            ListBox1.Items.Insert(0, ds)
+            ListBox1.SelectedIndex = 0
+        ElseIf sender.Equals(Bottoml) And ind < vl Then
+            ds = ListBox1.Items.Item(ind)
+            ListBox1.Items.RemoveAt(ind)
+            ListBox1.Items.Add(ds)
+            ListBox1.SelectedIndex = vl
         End If
+    End Sub
+
+    ''' <summary>
+    ''' A session is a text file: pli1, pli2, then one line per ListBox1 row.
+    ''' </summary>
+    Private Sub SaveSesionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSesionToolStripMenuItem.Click
+        SFDialog1.Filter = "Text files (*.txt)|*.txt"
+        If SFDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        FileOpen(1, SFDialog1.FileName, OpenMode.Output)
+        PrintLine(1, pli1.Text)
+        PrintLine(1, pli2.Text)
+        For Each row As String In ListBox1.Items
+            PrintLine(1, row)
+        Next
+        FileClose(1)
+    End Sub
+
+    Private Sub OpenFileToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileToolStripMenuItem2.Click
+        OFDialog1.Filter = "Text files (*.txt)|*.txt"
+        If OFDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' A pending edit is applied first, as ClaerList_Click does, so the list is enabled again.
+        If Change.Text = "اعمال" Then Change_Click(OpenFileToolStripMenuItem2, EventArgs.Empty)
+        ListBox1.Items.Clear()
+        FileOpen(1, OFDialog1.FileName, OpenMode.Input)
+        pli1.Text = LineInput(1)
+        pli2.Text = LineInput(1)
+        Do Until EOF(1)
+            ListBox1.Items.Add(LineInput(1))
+        Loop
+        FileClose(1)
+        ' No row is selected, so the list buttons wait for a selection, as after clearing the list.
+        Label_Empty.Visible = ListBox1.Items.Count = 0
+        ClaerList.Enabled = False
+        Change.Enabled = False
+        up.Enabled = False
+        Down.Enabled = False
+        Topl.Enabled = False
+        Bottoml.Enabled = False
+        listcount()
+        JonzMatrixToolStripMenuItem_Click(OpenFileToolStripMenuItem2, EventArgs.Empty)
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click

@@ -3,15 +3,6 @@ Public Class JonesTests
         Return String.Join(" ", form.in1.Text, form.in2.Text, form.in3.Text, form.in4.Text)
     End Function
 
-    ' Chooses an element, sets one of its options and adds it to the list.
-    Private Shared Sub Add(ByVal form As MainForm, ByVal element As Integer, Optional ByVal options As RadioButton = Nothing)
-        ' Picking the item already selected in the list raises the event as well.
-        If form.Matters.SelectedIndex = element Then Ui.Raise(form.Matters, "OnSelectedIndexChanged", EventArgs.Empty)
-        form.Matters.SelectedIndex = element
-        If options IsNot Nothing Then options.Checked = True
-        form.AddToList.PerformClick()
-    End Sub
-
     Private Shared Function Shown(ByVal ParamArray boxes() As Control) As String
         Return String.Join(" ", boxes.Select(Function(b) b.Text))
     End Function
@@ -25,8 +16,8 @@ Public Class JonesTests
     <Fact>
     Sub CalculateGivesTheTotalMatrixOutputAndEigenvectors()
         Using form As MainForm = Ui.StartJones()
-            Add(form, 1, form.T45)
-            Add(form, 0)
+            Ui.Add(form, 1, form.T45)
+            Ui.Add(form, 0)
             Calculate(form, "1", "1")
             Assert.Equal("1 i 0 0", Shown(form.TM1, form.TM2, form.TM3, form.TM4))
             Assert.Equal("1+i 0", Shown(form.ot1, form.ot2))
@@ -39,8 +30,8 @@ Public Class JonesTests
     Sub EigenvectorsFollowTheNonZeroEntries()
         Using form As MainForm = Ui.StartJones()
             ' The polariser first: the upper right entry is zero, so the lower left one is used.
-            Add(form, 0)
-            Add(form, 1, form.T45)
+            Ui.Add(form, 0)
+            Ui.Add(form, 1, form.T45)
             Calculate(form, "1", "1")
             Assert.Equal("1 0 i 0", Shown(form.TM1, form.TM2, form.TM3, form.TM4))
             Assert.Equal("1 i", Shown(form.ot1, form.ot2))
@@ -49,15 +40,15 @@ Public Class JonesTests
             form.AllDelete.Checked = True
             form.ListBox1.SelectedIndex = 0
             form.ClaerList.PerformClick()
-            Add(form, 1)
+            Ui.Add(form, 1)
             Calculate(form, "1", "1")
             Assert.Equal("1 i", Shown(form.lam1_val, form.lam2_val))
             Assert.Equal("1 0 0 1", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
             ' Horizontal then vertical polariser lets nothing through.
             form.ListBox1.SelectedIndex = 0
             form.ClaerList.PerformClick()
-            Add(form, 0)
-            Add(form, 0, form.GHAEM)
+            Ui.Add(form, 0)
+            Ui.Add(form, 0, form.GHAEM)
             Calculate(form, "1", "1")
             Assert.Equal("0 0 0 0 0 0", Shown(form.TM1, form.TM2, form.TM3, form.TM4, form.ot1, form.ot2))
         End Using
@@ -66,7 +57,7 @@ Public Class JonesTests
     <Fact>
     Sub AnUnreadableOrEmptyLightIsMarkedAndNothingIsComputed()
         Using form As MainForm = Ui.StartJones()
-            Add(form, 0)
+            Ui.Add(form, 0)
             Dim answered = Ui.Answer(True)
             Calculate(form, "abc", "1")
             Assert.True(answered())

@@ -36,6 +36,15 @@ Module Ui
         Return Function() came
     End Function
 
+    ' Chooses an element, sets one of its options and adds it to the list.
+    Sub Add(ByVal form As MainForm, ByVal element As Integer, Optional ByVal options As RadioButton = Nothing)
+        ' Picking the item already selected in the list raises the event as well.
+        If form.Matters.SelectedIndex = element Then Ui.Raise(form.Matters, "OnSelectedIndexChanged", EventArgs.Empty)
+        form.Matters.SelectedIndex = element
+        If options IsNot Nothing Then options.Checked = True
+        form.AddToList.PerformClick()
+    End Sub
+
     ' Raises a control's own event, such as a mouse press on the chart, the way its window would.
     Sub Raise(ByVal target As Object, ByVal name As String, ByVal args As EventArgs)
         target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})

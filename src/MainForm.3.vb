@@ -673,12 +673,9 @@ Partial Public Class MainForm
         FileClose(1)
         ' No row is selected, so the list buttons wait for a selection, as after clearing the list.
         Label_Empty.Visible = ListBox1.Items.Count = 0
-        ClaerList.Enabled = False
-        Change.Enabled = False
-        up.Enabled = False
-        Down.Enabled = False
-        Topl.Enabled = False
-        Bottoml.Enabled = False
+        For Each button As Control In {ClaerList, Change, up, Down, Topl, Bottoml}
+            button.Enabled = False
+        Next
         listcount()
         JonzMatrixToolStripMenuItem_Click(OpenFileToolStripMenuItem2, EventArgs.Empty)
     End Sub

@@ -1,8 +1,7 @@
 Public Class JoinTests
     <Fact>
     Sub EitherAdvanceButtonGrowsTheFormAndShrinksItBack()
-        Using form As MainForm = Ui.Start()
-            form.JonzMatrixToolStripMenuItem.PerformClick()
+        Using form As MainForm = Ui.StartJones()
             Dim height As Integer = form.Height
             form.Button1.PerformClick()
             Assert.Equal(height + 166, form.Height)

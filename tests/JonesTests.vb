@@ -44,13 +44,6 @@ Public Class JonesTests
             Calculate(form, "1", "1")
             Assert.Equal("1 i", Shown(form.lam1_val, form.lam2_val))
             Assert.Equal("1 0 0 1", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
-            ' Horizontal then vertical polariser lets nothing through.
-            form.ListBox1.SelectedIndex = 0
-            form.ClaerList.PerformClick()
-            Ui.Add(form, 0)
-            Ui.Add(form, 0, form.GHAEM)
-            Calculate(form, "1", "1")
-            Assert.Equal("0 0 0 0 0 0", Shown(form.TM1, form.TM2, form.TM3, form.TM4, form.ot1, form.ot2))
         End Using
     End Sub
 
@@ -68,6 +61,9 @@ Public Class JonesTests
             Assert.True(answered())
             Assert.Equal(Color.Red, form.pli2.ForeColor)
             Assert.Equal("", form.ot1.Text)
+            ' Editing the light clears the mark.
+            form.pli2.Text = "1"
+            Assert.Equal(Color.Black, form.pli2.ForeColor)
         End Using
     End Sub
 

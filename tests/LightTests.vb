@@ -50,21 +50,6 @@ Public Class LightTests
     End Sub
 
     <Fact>
-    Sub EditingTheLightClearsItsRedMark()
-        Using form As MainForm = Ui.StartJones()
-            form.ListBox1.Items.Clear()
-            Dim answered = Ui.Answer(True)
-            form.pli1.Text = "abc"
-            form.pli2.Text = "1"
-            form.Calculate.PerformClick()
-            Assert.True(answered())
-            Assert.Equal(Color.Red, form.pli1.ForeColor)
-            form.pli1.Text = "1"
-            Assert.Equal(Color.Black, form.pli1.ForeColor)
-        End Using
-    End Sub
-
-    <Fact>
     Sub EnteringAComboOpensItsList()
         Using form As MainForm = Ui.StartJones()
             form.pli1.Focus()

@@ -44,6 +44,13 @@ Public Class JonesTests
             Calculate(form, "1", "1")
             Assert.Equal("1 i", Shown(form.lam1_val, form.lam2_val))
             Assert.Equal("1 0 0 1", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
+            ' At 45 degrees the discriminant is -4, whose root is 2i.
+            form.ListBox1.SelectedIndex = 0
+            form.ClaerList.PerformClick()
+            Ui.Add(form, 1, form.T45)
+            Calculate(form, "1", "1")
+            Assert.Equal("1+i 1-i", Shown(form.lam1_val, form.lam2_val))
+            Assert.Equal("i i i -i", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
         End Using
     End Sub
 

@@ -115,19 +115,20 @@ Public Class Complex
     End Function
 
     Public Function sqrt() As Complex
-        ' sqrt(z) = i*sqrt(-z), so a negative real part is flipped first and the root is turned by
-        ' i. Example: -4 gives ra = 2, ph = 0, result 2i.
-        Dim n As New Complex(0, 0), sign As Boolean = False
+        ' sqrt(z) = i*sqrt(-z), so a negative real part is flipped first, in a copy z that leaves
+        ' this value as it was, and the root is turned by i. Example: -4 gives ra = 2, ph = 0,
+        ' result 2i.
+        Dim n As New Complex(0, 0), sign As Boolean = False, z As New Complex(Me.real, Me.image)
         If Me.real < 0 Then
-            Me.real = Me.real * -1
-            Me.image = Me.image * -1
+            z.real = z.real * -1
+            z.image = z.image * -1
             sign = True
         ElseIf Me = n Then
             Return n
         End If
         Dim ph#, ra#
-        ph = Me.phi / 2
-        ra = Math.Sqrt(Me.radial)
+        ph = z.phi / 2
+        ra = Math.Sqrt(z.radial)
         If (sign) Then
             n.image = ra * Math.Cos(ph)
             n.real = -1 * ra * Math.Sin(ph)

@@ -55,6 +55,13 @@ Public Class JonesTests
     End Sub
 
     <Fact>
+    Sub TheSquareRootLeavesItsValueAsItWas()
+        Dim z As New Complex(-4, 0)
+        Assert.Equal("2i", z.sqrt().display())
+        Assert.Equal("-4", z.display())
+    End Sub
+
+    <Fact>
     Sub AnUnreadableOrEmptyLightIsMarkedAndNothingIsComputed()
         Using form As MainForm = Ui.StartJones()
             Ui.Add(form, 0)

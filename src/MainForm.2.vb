@@ -109,11 +109,12 @@ Partial Public Class MainForm
                 w1b = dw.Value
                 For i As Integer = -360 To 360 Step TrackBar1.Value
                     dl = i * PI / 180.0
-                    ' tmp grows with t squared, so the amplitude PI*Sqrt(1/tmp) falls over time.
-                    ' At t = 0 it is PI/|alpha|.
+                    ' tmp grows with t squared, so the amplitude PI*Sqrt(1/tmp) falls over time
+                    ' while the exponent, divided by tmp, widens the packet. At t = 0 the
+                    ' amplitude is PI/|alpha|.
                     tmp = delta_w ^ 2 + delta_k ^ 2 * t ^ 2
                     ' The packet centre moves at dw/dk, so dk must not be zero.
-                    Domain = PI * Sqrt(1 / tmp) * E ^ (delta_w * (dl - w1b / w1 * t) ^ 2 / -2 * tmp)
+                    Domain = PI * Sqrt(1 / tmp) * E ^ (delta_w * (dl - w1b / w1 * t) ^ 2 / (-2 * tmp))
                     dA = Domain * Cos(k0 * dl - w0 * t)
                     Chart1.Series(0).Points.AddXY(dl, dA)
                     ' Envelope points are added only where |Domain| > 0.01, so the ±envelope lines

@@ -29,8 +29,13 @@ Public Class WaveTests
             form.NUD1.Value = 0
             form.StepDraw.PerformClick()
             Assert.Equal(Math.PI, Ui.Ys(form, 2).Max(), 3)
+            Dim envelope As Integer = form.Chart1.Series(2).Points.Count
             form.StepDraw.PerformClick()
             Assert.True(Ui.Ys(form, 2).Max() < Math.PI)
+            ' It spreads out as it falls.
+            form.NUD1.Value = 2
+            form.StepDraw.PerformClick()
+            Assert.True(form.Chart1.Series(2).Points.Count > envelope)
             ' Fourier series: one odd harmonic is 4/PI*sin x; each step adds a term.
             form.RadioButton2.Checked = True
             Assert.Empty(form.Chart1.Series(0).Points)

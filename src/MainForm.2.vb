@@ -156,10 +156,12 @@ Partial Public Class MainForm
         Button2.Visible = False
         Panel2.Visible = False
         ' Height changes 2 pixels at a time until it differs from the start by exactly 166, which
-        ' is 83 steps. The form must be free to reach that height.
+        ' is 83 steps. A form that cannot take the next height (maximized, or at its size limit)
+        ' stops where it is.
         Do Until Math.Abs(y - w) = 166
             y = Me.Size.Height + sign * 2
             Me.Size = New Size(Me.Size.Width, y)
+            If Me.Size.Height <> y Then Exit Do
         Loop
         Panel2.Visible = True
         Button2.Visible = True

@@ -303,7 +303,7 @@ Partial Public Class MainForm
                     ListBox1.Items.Add(" a ")
                 Next
                 For k = ListBox1.Items.Count - 1 To ListBox1.SelectedIndex + NUDJZ1.Value Step -1
-                    ListBox1.Items.Item(k) = ListBox1.Items.Item(k - NUDJZ1.Value)
+                    ListBox1.Items.Item(k) = ListBox1.Items.Item(k - NUDJZ1.Value + 1)
                 Next
                 listcount()
             End If

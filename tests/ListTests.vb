@@ -25,6 +25,20 @@ Public Class ListTests
     End Sub
 
     <Fact>
+    Sub AnEditWithACountReplacesTheRowWithThatManyRows()
+        Using form As MainForm = Ui.StartJones()
+            Ui.Add(form, 0)
+            Ui.Add(form, 1)
+            Ui.Add(form, 2)
+            form.ListBox1.SelectedIndex = 0
+            form.Change.PerformClick()
+            form.NUDJZ1.Value = 3
+            form.Change.PerformClick()
+            Assert.Equal("1 1 1 2 3", Rows(form))
+        End Using
+    End Sub
+
+    <Fact>
     Sub ASavedSessionOpensBackAndCalculatesTheSame()
         Using form As MainForm = Ui.StartJones()
             Ui.Add(form, 1, form.T45)

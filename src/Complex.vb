@@ -71,6 +71,7 @@ Public Class Complex
                 str(1) = ""
             ElseIf (II = -1) Then
                 str(1) = "-"
+                If (two = True) Then str(1) = vbCrLf & "-"
             End If
         End If
 

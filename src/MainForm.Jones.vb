@@ -231,7 +231,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Function rest()
+    Private Sub rest()
         Matters.Text = "یک ماده انتخاب کنید"
         LabelMatter.Text = "(ماده)"
         Matters.ForeColor = Color.DimGray
@@ -240,14 +240,14 @@ Partial Public Class MainForm
         in2.Text = "0"
         in3.Text = "0"
         in4.Text = "1"
-    End Function
+    End Sub
 
     ''' <summary>
     ''' All groups are reset first, then only the group for index a is enabled. -1 and 2 enable
     ''' none. Resetting the radios and phases fires handlers that may rewrite in1..in4, so callers
     ''' set fixed entries afterwards.
     ''' </summary>
-    Private Function vis(ByVal a As Integer)
+    Private Sub vis(ByVal a As Integer)
         LW.Enabled = False
         L4W.Enabled = False
         CW.Enabled = False
@@ -269,7 +269,7 @@ Partial Public Class MainForm
             Case 4
                 CW.Enabled = True
         End Select
-    End Function
+    End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         up.Enabled = True
@@ -691,11 +691,11 @@ Partial Public Class MainForm
         If AboutBox1.Visible = False Then AboutBox1.ShowDialog()
     End Sub
 
-    Private Function listcount()
+    Private Sub listcount()
         Labelcount.Text = "تعداد موارد لیست‎:‏ " & ListBox1.Items.Count
         ' Shows a 1-based index, so no selection shows 0.
         LabelIndex.Text = "اندیس انتخاب‌شده‎:‏ " & (ListBox1.SelectedIndex + 1)
-    End Function
+    End Sub
 
 
     Private Sub LW_BindingContextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LW.BindingContextChanged, R45.CheckedChanged, GHAEM.CheckedChanged, OFOGHI.CheckedChanged, mn.CheckedChanged, pl.CheckedChanged

@@ -99,18 +99,18 @@ Partial Class MainForm
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.Help_Menu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.tt_Aboat = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tt_About = New System.Windows.Forms.ToolStripMenuItem()
         Me.tt_Exit = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.right_C_Calc = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ComBoxPrisicon = New System.Windows.Forms.ToolStripComboBox()
+        Me.ComboBoxPrecision = New System.Windows.Forms.ToolStripComboBox()
         Me.Tool_Menu = New System.Windows.Forms.MenuStrip()
         Me.tt_Tool = New System.Windows.Forms.ToolStripMenuItem()
         Me.DrawWavesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.JonzMatrixToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Jonse2ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenFileToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveSesionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveSessionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.tt_Help = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -136,7 +136,7 @@ Partial Class MainForm
         Me.Label33 = New System.Windows.Forms.Label()
         Me.PhaseY = New System.Windows.Forms.NumericUpDown()
         Me.PhaseX = New System.Windows.Forms.NumericUpDown()
-        Me.Sighn45 = New System.Windows.Forms.GroupBox()
+        Me.Sign45 = New System.Windows.Forms.GroupBox()
         Me.mn = New System.Windows.Forms.RadioButton()
         Me.pl = New System.Windows.Forms.RadioButton()
         Me.AddToList = New System.Windows.Forms.Button()
@@ -179,7 +179,7 @@ Partial Class MainForm
         Me.Topl = New System.Windows.Forms.Button()
         Me.Bottoml = New System.Windows.Forms.Button()
         Me.Panel5 = New System.Windows.Forms.Panel()
-        Me.ClaerList = New System.Windows.Forms.Button()
+        Me.ClearList = New System.Windows.Forms.Button()
         Me.SelectedDelete = New System.Windows.Forms.RadioButton()
         Me.AllDelete = New System.Windows.Forms.RadioButton()
         Me.Labelcount = New System.Windows.Forms.Label()
@@ -196,8 +196,8 @@ Partial Class MainForm
         Me.tb22 = New System.Windows.Forms.TextBox()
         Me.tb24 = New System.Windows.Forms.TextBox()
         Me.Panel4 = New System.Windows.Forms.Panel()
-        Me.removFlight = New System.Windows.Forms.Button()
-        Me.addTlight = New System.Windows.Forms.Button()
+        Me.removeLight = New System.Windows.Forms.Button()
+        Me.addLight = New System.Windows.Forms.Button()
         Me.testing1 = New System.Windows.Forms.GroupBox()
         Me.tb11 = New System.Windows.Forms.TextBox()
         Me.tb13 = New System.Windows.Forms.TextBox()
@@ -254,7 +254,7 @@ Partial Class MainForm
         Me.PhaseBox.SuspendLayout()
         CType(Me.PhaseY, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PhaseX, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Sighn45.SuspendLayout()
+        Me.Sign45.SuspendLayout()
         CType(Me.NUDJZ1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Input.SuspendLayout()
         Me.CW.SuspendLayout()
@@ -1228,15 +1228,15 @@ Partial Class MainForm
         '
         'Help_Menu
         '
-        Me.Help_Menu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tt_Aboat, Me.tt_Exit})
+        Me.Help_Menu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tt_About, Me.tt_Exit})
         Me.Help_Menu.Name = "ContextMenuStrip1"
         Me.Help_Menu.Size = New System.Drawing.Size(108, 48)
         '
-        'tt_Aboat
+        'tt_About
         '
-        Me.tt_Aboat.Name = "tt_Aboat"
-        Me.tt_Aboat.Size = New System.Drawing.Size(107, 22)
-        Me.tt_Aboat.Text = "&About"
+        Me.tt_About.Name = "tt_About"
+        Me.tt_About.Size = New System.Drawing.Size(107, 22)
+        Me.tt_About.Text = "&About"
         '
         'tt_Exit
         '
@@ -1255,20 +1255,20 @@ Partial Class MainForm
         '
         'right_C_Calc
         '
-        Me.right_C_Calc.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComBoxPrisicon})
+        Me.right_C_Calc.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ComboBoxPrecision})
         Me.right_C_Calc.Name = "right_C_Calc"
         Me.right_C_Calc.Size = New System.Drawing.Size(182, 31)
         '
-        'ComBoxPrisicon
+        'ComboBoxPrecision
         '
-        Me.ComBoxPrisicon.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.ComBoxPrisicon.AutoToolTip = True
-        Me.ComBoxPrisicon.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6"})
-        Me.ComBoxPrisicon.Name = "ComBoxPrisicon"
-        Me.ComBoxPrisicon.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.ComBoxPrisicon.Size = New System.Drawing.Size(121, 23)
-        Me.ComBoxPrisicon.Text = "دقت=۲"
-        Me.ComBoxPrisicon.ToolTipText = "گرد کردن ارقام اعشار"
+        Me.ComboBoxPrecision.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.ComboBoxPrecision.AutoToolTip = True
+        Me.ComboBoxPrecision.Items.AddRange(New Object() {"0", "1", "2", "3", "4", "5", "6"})
+        Me.ComboBoxPrecision.Name = "ComboBoxPrecision"
+        Me.ComboBoxPrecision.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ComboBoxPrecision.Size = New System.Drawing.Size(121, 23)
+        Me.ComboBoxPrecision.Text = "دقت=۲"
+        Me.ComboBoxPrecision.ToolTipText = "گرد کردن ارقام اعشار"
         '
         'Tool_Menu
         '
@@ -1301,7 +1301,7 @@ Partial Class MainForm
         'JonzMatrixToolStripMenuItem
         '
         Me.JonzMatrixToolStripMenuItem.CheckOnClick = True
-        Me.JonzMatrixToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Jonse2ToolStripMenuItem1, Me.OpenFileToolStripMenuItem2, Me.SaveSesionToolStripMenuItem})
+        Me.JonzMatrixToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Jonse2ToolStripMenuItem1, Me.OpenFileToolStripMenuItem2, Me.SaveSessionToolStripMenuItem})
         Me.JonzMatrixToolStripMenuItem.Name = "JonzMatrixToolStripMenuItem"
         Me.JonzMatrixToolStripMenuItem.ShortcutKeyDisplayString = ""
         Me.JonzMatrixToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
@@ -1322,13 +1322,13 @@ Partial Class MainForm
         Me.OpenFileToolStripMenuItem2.Size = New System.Drawing.Size(194, 22)
         Me.OpenFileToolStripMenuItem2.Text = "&Open Session"
         '
-        'SaveSesionToolStripMenuItem
+        'SaveSessionToolStripMenuItem
         '
-        Me.SaveSesionToolStripMenuItem.Image = CType(resources.GetObject("SaveSesionToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.SaveSesionToolStripMenuItem.Name = "SaveSesionToolStripMenuItem"
-        Me.SaveSesionToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
-        Me.SaveSesionToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.SaveSesionToolStripMenuItem.Text = "&Save Session as"
+        Me.SaveSessionToolStripMenuItem.Image = CType(resources.GetObject("SaveSessionToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.SaveSessionToolStripMenuItem.Name = "SaveSessionToolStripMenuItem"
+        Me.SaveSessionToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SaveSessionToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
+        Me.SaveSessionToolStripMenuItem.Text = "&Save Session as"
         '
         'tt_Help
         '
@@ -1442,7 +1442,7 @@ Partial Class MainForm
         Me.GroupBox5.Controls.Add(Me.LW)
         Me.GroupBox5.Controls.Add(Me.L4W)
         Me.GroupBox5.Controls.Add(Me.PhaseBox)
-        Me.GroupBox5.Controls.Add(Me.Sighn45)
+        Me.GroupBox5.Controls.Add(Me.Sign45)
         Me.GroupBox5.Controls.Add(Me.AddToList)
         Me.GroupBox5.Controls.Add(Me.NUDJZ1)
         Me.GroupBox5.Controls.Add(Me.Input)
@@ -1619,19 +1619,19 @@ Partial Class MainForm
         Me.PhaseX.Size = New System.Drawing.Size(59, 20)
         Me.PhaseX.TabIndex = 0
         '
-        'Sighn45
+        'Sign45
         '
-        Me.Sighn45.Controls.Add(Me.mn)
-        Me.Sighn45.Controls.Add(Me.pl)
-        Me.Sighn45.Enabled = False
-        Me.Sighn45.Font = New System.Drawing.Font("B Yekan", 9.0!)
-        Me.Sighn45.Location = New System.Drawing.Point(101, 157)
-        Me.Sighn45.Name = "Sighn45"
-        Me.Sighn45.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.Sighn45.Size = New System.Drawing.Size(121, 40)
-        Me.Sighn45.TabIndex = 5
-        Me.Sighn45.TabStop = False
-        Me.Sighn45.Text = "علامت 45 درجه"
+        Me.Sign45.Controls.Add(Me.mn)
+        Me.Sign45.Controls.Add(Me.pl)
+        Me.Sign45.Enabled = False
+        Me.Sign45.Font = New System.Drawing.Font("B Yekan", 9.0!)
+        Me.Sign45.Location = New System.Drawing.Point(101, 157)
+        Me.Sign45.Name = "Sign45"
+        Me.Sign45.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Sign45.Size = New System.Drawing.Size(121, 40)
+        Me.Sign45.TabIndex = 5
+        Me.Sign45.TabStop = False
+        Me.Sign45.Text = "علامت 45 درجه"
         '
         'mn
         '
@@ -2138,7 +2138,7 @@ Partial Class MainForm
         Me.Panel5.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Panel5.Controls.Add(Me.Change)
-        Me.Panel5.Controls.Add(Me.ClaerList)
+        Me.Panel5.Controls.Add(Me.ClearList)
         Me.Panel5.Controls.Add(Me.SelectedDelete)
         Me.Panel5.Controls.Add(Me.AllDelete)
         Me.Panel5.Controls.Add(Me.Labelcount)
@@ -2149,17 +2149,17 @@ Partial Class MainForm
         Me.Panel5.Size = New System.Drawing.Size(530, 42)
         Me.Panel5.TabIndex = 10
         '
-        'ClaerList
+        'ClearList
         '
-        Me.ClaerList.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.ClaerList.Enabled = False
-        Me.ClaerList.Font = New System.Drawing.Font("B Yekan", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.ClaerList.Location = New System.Drawing.Point(0, 4)
-        Me.ClaerList.Name = "ClaerList"
-        Me.ClaerList.Size = New System.Drawing.Size(108, 35)
-        Me.ClaerList.TabIndex = 4
-        Me.ClaerList.Text = "پاک کردن لیست"
-        Me.ClaerList.UseVisualStyleBackColor = True
+        Me.ClearList.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.ClearList.Enabled = False
+        Me.ClearList.Font = New System.Drawing.Font("B Yekan", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.ClearList.Location = New System.Drawing.Point(0, 4)
+        Me.ClearList.Name = "ClearList"
+        Me.ClearList.Size = New System.Drawing.Size(108, 35)
+        Me.ClearList.TabIndex = 4
+        Me.ClearList.Text = "پاک کردن لیست"
+        Me.ClearList.UseVisualStyleBackColor = True
         '
         'SelectedDelete
         '
@@ -2343,8 +2343,8 @@ Partial Class MainForm
         Me.Panel4.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Panel4.Controls.Add(Me.removFlight)
-        Me.Panel4.Controls.Add(Me.addTlight)
+        Me.Panel4.Controls.Add(Me.removeLight)
+        Me.Panel4.Controls.Add(Me.addLight)
         Me.Panel4.Controls.Add(Me.testing2)
         Me.Panel4.Controls.Add(Me.testing1)
         Me.Panel4.Controls.Add(Me.PnlInpt)
@@ -2372,33 +2372,33 @@ Partial Class MainForm
         Me.Panel4.TabIndex = 0
         Me.Panel4.Visible = False
         '
-        'removFlight
+        'removeLight
         '
-        Me.removFlight.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.removFlight.BackColor = System.Drawing.Color.Transparent
-        Me.removFlight.BackgroundImage = CType(resources.GetObject("removFlight.BackgroundImage"), System.Drawing.Image)
-        Me.removFlight.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.removFlight.Font = New System.Drawing.Font("Lucida Bright", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.removFlight.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.removFlight.Location = New System.Drawing.Point(436, 33)
-        Me.removFlight.Name = "removFlight"
-        Me.removFlight.Size = New System.Drawing.Size(28, 28)
-        Me.removFlight.TabIndex = 15
-        Me.removFlight.UseVisualStyleBackColor = False
+        Me.removeLight.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.removeLight.BackColor = System.Drawing.Color.Transparent
+        Me.removeLight.BackgroundImage = CType(resources.GetObject("removeLight.BackgroundImage"), System.Drawing.Image)
+        Me.removeLight.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.removeLight.Font = New System.Drawing.Font("Lucida Bright", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.removeLight.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.removeLight.Location = New System.Drawing.Point(436, 33)
+        Me.removeLight.Name = "removeLight"
+        Me.removeLight.Size = New System.Drawing.Size(28, 28)
+        Me.removeLight.TabIndex = 15
+        Me.removeLight.UseVisualStyleBackColor = False
         '
-        'addTlight
+        'addLight
         '
-        Me.addTlight.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.addTlight.BackColor = System.Drawing.Color.Transparent
-        Me.addTlight.BackgroundImage = CType(resources.GetObject("addTlight.BackgroundImage"), System.Drawing.Image)
-        Me.addTlight.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.addTlight.Font = New System.Drawing.Font("Lucida Bright", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.addTlight.ForeColor = System.Drawing.Color.Lime
-        Me.addTlight.Location = New System.Drawing.Point(436, 6)
-        Me.addTlight.Name = "addTlight"
-        Me.addTlight.Size = New System.Drawing.Size(28, 28)
-        Me.addTlight.TabIndex = 14
-        Me.addTlight.UseVisualStyleBackColor = False
+        Me.addLight.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.addLight.BackColor = System.Drawing.Color.Transparent
+        Me.addLight.BackgroundImage = CType(resources.GetObject("addLight.BackgroundImage"), System.Drawing.Image)
+        Me.addLight.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.addLight.Font = New System.Drawing.Font("Lucida Bright", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.addLight.ForeColor = System.Drawing.Color.Lime
+        Me.addLight.Location = New System.Drawing.Point(436, 6)
+        Me.addLight.Name = "addLight"
+        Me.addLight.Size = New System.Drawing.Size(28, 28)
+        Me.addLight.TabIndex = 14
+        Me.addLight.UseVisualStyleBackColor = False
         '
         'testing1
         '
@@ -2545,8 +2545,8 @@ Partial Class MainForm
         Me.PhaseBox.PerformLayout()
         CType(Me.PhaseY, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PhaseX, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Sighn45.ResumeLayout(False)
-        Me.Sighn45.PerformLayout()
+        Me.Sign45.ResumeLayout(False)
+        Me.Sign45.PerformLayout()
         CType(Me.NUDJZ1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Input.ResumeLayout(False)
         Me.Input.PerformLayout()

@@ -11,7 +11,7 @@ Partial Class MainForm
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents right_C_Calc As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ComBoxPrisicon As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ComboBoxPrecision As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents Labelsample As System.Windows.Forms.Label
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents Label29 As System.Windows.Forms.Label
@@ -32,7 +32,7 @@ Partial Class MainForm
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents PhaseY As System.Windows.Forms.NumericUpDown
     Friend WithEvents PhaseX As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Sighn45 As System.Windows.Forms.GroupBox
+    Friend WithEvents Sign45 As System.Windows.Forms.GroupBox
     Friend WithEvents mn As System.Windows.Forms.RadioButton
     Friend WithEvents pl As System.Windows.Forms.RadioButton
     Friend WithEvents AddToList As System.Windows.Forms.Button

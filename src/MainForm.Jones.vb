@@ -49,7 +49,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Form1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub MainForm_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         ' A minimized window leaves both buttons as they were.
         If WindowState = FormWindowState.Maximized Then
             Button2.Visible = False
@@ -71,12 +71,12 @@ Partial Public Class MainForm
         If e.KeyCode = Keys.Space Then Playbutton_Click(NUD1, EventArgs.Empty)
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tt_Aboat.Click
+    Private Sub tt_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tt_About.Click
         ' ShowDialog on a form that is already shown throws, so the call is skipped then.
         If Not AboutBox1.Visible Then AboutBox1.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tt_Exit.Click
+    Private Sub tt_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tt_Exit.Click
         Me.Close()
     End Sub
 
@@ -98,7 +98,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub Button4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayButton.MouseDown
+    Private Sub PlayButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayButton.MouseDown
         ' MouseDown fires before Click, so Playbutton_Click sets the final image after this one.
         ipl2 = ipl2 * -1
         If ipl2 < 0 Then PlayButton.Image = ImageList1.Images(2) Else PlayButton.Image = ImageList1.Images(3)
@@ -147,14 +147,14 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub addTlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addTlight.Click
+    Private Sub addLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addLight.Click
         ' tt numbers the added lights, so that no number is given twice after a removal.
         Lights.Items.Add(tt & ") نور  ‎: ‏ ‎" & pli1.Text & "‎,‏‎ " & pli2.Text)
         tt += 1
         saveLights()
     End Sub
 
-    Private Sub removFlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removFlight.Click
+    Private Sub removeLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeLight.Click
         If Lights.SelectedIndex > 2 Then
             Lights.Items.RemoveAt(Lights.SelectedIndex)
             saveLights()
@@ -162,7 +162,7 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Writes Lights.datW as Form1_Load reads it: tt, then one line per added light.
+    ''' Writes Lights.datW as MainForm_Load reads it: tt, then one line per added light.
     ''' </summary>
     Private Sub saveLights()
         FileOpen(1, "Lights.datW", OpenMode.Output)
@@ -251,7 +251,7 @@ Partial Public Class MainForm
         LW.Enabled = False
         L4W.Enabled = False
         CW.Enabled = False
-        Sighn45.Enabled = False
+        Sign45.Enabled = False
         PhaseBox.Enabled = False
         OFOGHI.Checked = True
         TOFOGHI.Checked = True
@@ -277,7 +277,7 @@ Partial Public Class MainForm
         Topl.Enabled = True
         Bottoml.Enabled = True
         Change.Enabled = True
-        ClaerList.Enabled = True
+        ClearList.Enabled = True
         listcount()
     End Sub
 
@@ -560,12 +560,12 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub ComBoxPrisicon_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComBoxPrisicon.TextChanged, ComBoxPrisicon.Click
+    Private Sub ComboBoxPrecision_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxPrecision.TextChanged, ComboBoxPrecision.Click
         ' The box then shows the choice as at start, which is not one of the items, so it is not
         ' read back as a new choice.
-        If Not ComBoxPrisicon.Items.Contains(ComBoxPrisicon.Text) Then Exit Sub
-        delicacy = Val(ComBoxPrisicon.Text)
-        ComBoxPrisicon.Text = "دقت=" & ChrW(&H6F0 + delicacy)
+        If Not ComboBoxPrecision.Items.Contains(ComboBoxPrecision.Text) Then Exit Sub
+        delicacy = Val(ComboBoxPrecision.Text)
+        ComboBoxPrecision.Text = "دقت=" & ChrW(&H6F0 + delicacy)
         showResults()
     End Sub
 
@@ -574,10 +574,10 @@ Partial Public Class MainForm
         sender.SelectAll()
     End Sub
 
-    Private Sub ClaerList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClaerList.Click
+    Private Sub ClearList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearList.Click
         Dim ind As Integer
         ' A pending edit is applied first so the list is re-enabled before rows change.
-        If Change.Text = "اعمال" Then Change_Click(ClaerList, EventArgs.Empty)
+        If Change.Text = "اعمال" Then Change_Click(ClearList, EventArgs.Empty)
         ' With no selection, the first row is the one removed.
         If ListBox1.SelectedIndex > 0 Then ind = ListBox1.SelectedIndex Else ind = 0
         If SelectedDelete.Checked Then
@@ -590,7 +590,7 @@ Partial Public Class MainForm
             End If
             If ListBox1.Items.Count = 0 Then
                 Label_Empty.Visible = True
-                ClaerList.Enabled = False
+                ClearList.Enabled = False
                 Change.Enabled = False
                 up.Enabled = False
                 Down.Enabled = False
@@ -600,7 +600,7 @@ Partial Public Class MainForm
         ElseIf AllDelete.Checked Then
             ListBox1.Items.Clear()
             Label_Empty.Visible = True
-            ClaerList.Enabled = False
+            ClearList.Enabled = False
             Change.Enabled = False
             up.Enabled = False
             Down.Enabled = False
@@ -646,7 +646,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' A session is a text file: pli1, pli2, then one line per ListBox1 row.
     ''' </summary>
-    Private Sub SaveSesionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSesionToolStripMenuItem.Click
+    Private Sub SaveSessionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSessionToolStripMenuItem.Click
         SFDialog1.Filter = "Text files (*.txt)|*.txt"
         If SFDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         FileOpen(1, SFDialog1.FileName, OpenMode.Output)
@@ -661,7 +661,7 @@ Partial Public Class MainForm
     Private Sub OpenFileToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileToolStripMenuItem2.Click
         OFDialog1.Filter = "Text files (*.txt)|*.txt"
         If OFDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ' A pending edit is applied first, as ClaerList_Click does, so the list is enabled again.
+        ' A pending edit is applied first, as ClearList_Click does, so the list is enabled again.
         If Change.Text = "اعمال" Then Change_Click(OpenFileToolStripMenuItem2, EventArgs.Empty)
         ListBox1.Items.Clear()
         FileOpen(1, OFDialog1.FileName, OpenMode.Input)
@@ -673,7 +673,7 @@ Partial Public Class MainForm
         FileClose(1)
         ' No row is selected, so the list buttons wait for a selection, as after clearing the list.
         Label_Empty.Visible = ListBox1.Items.Count = 0
-        For Each button As Control In {ClaerList, Change, up, Down, Topl, Bottoml}
+        For Each button As Control In {ClearList, Change, up, Down, Topl, Bottoml}
             button.Enabled = False
         Next
         listcount()
@@ -687,7 +687,7 @@ Partial Public Class MainForm
         dr = Path.GetFullPath("Waves_Help.PDF")
         Process.Start(dr)
     End Sub
-    Private Sub AbautToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         If AboutBox1.Visible = False Then AboutBox1.ShowDialog()
     End Sub
 
@@ -702,20 +702,20 @@ Partial Public Class MainForm
         ' pl and mn are shared with L4W_Enter, so each handler acts only for its own type digit.
         If Val(LabelMatter.Text(0)) = 1 Then
             If OFOGHI.Checked Then
-                Sighn45.Enabled = False
+                Sign45.Enabled = False
                 in1.Text = "1"
                 in2.Text = "0"
                 in3.Text = "0"
                 in4.Text = "0"
             ElseIf GHAEM.Checked Then
-                Sighn45.Enabled = False
+                Sign45.Enabled = False
                 in1.Text = "0"
                 in2.Text = "0"
                 in3.Text = "0"
                 in4.Text = "1"
 
             ElseIf R45.Checked Then
-                Sighn45.Enabled = True
+                Sign45.Enabled = True
                 If pl.Checked Then
                     in1.Text = "1"
                     in2.Text = "1"
@@ -749,19 +749,19 @@ Partial Public Class MainForm
     Private Sub L4W_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles L4W.Enter, L4W.BindingContextChanged, T45.CheckedChanged, TGHAEM.CheckedChanged, TOFOGHI.CheckedChanged, mn.CheckedChanged, pl.CheckedChanged
         If Val(LabelMatter.Text(0)) = 2 Then
             If TOFOGHI.Checked Then
-                Sighn45.Enabled = False
+                Sign45.Enabled = False
                 in1.Text = "1"
                 in2.Text = "0"
                 in3.Text = "0"
                 in4.Text = "i"
             ElseIf TGHAEM.Checked Then
-                Sighn45.Enabled = False
+                Sign45.Enabled = False
                 in1.Text = "1"
                 in2.Text = "0"
                 in3.Text = "0"
                 in4.Text = "-i"
             ElseIf T45.Checked Then
-                Sighn45.Enabled = True
+                Sign45.Enabled = True
                 If pl.Checked Then
                     in1.Text = "1"
                     in2.Text = "i"

@@ -79,7 +79,7 @@ Partial Class MainForm
     Friend WithEvents Panel3 As Panel
     Friend WithEvents NotifyIcon1 As NotifyIcon
     Friend WithEvents Help_Menu As ContextMenuStrip
-    Friend WithEvents tt_Aboat As ToolStripMenuItem
+    Friend WithEvents tt_About As ToolStripMenuItem
     Friend WithEvents tt_Exit As ToolStripMenuItem
     Friend WithEvents PlayButton As Button
     Friend WithEvents ImageList1 As ImageList

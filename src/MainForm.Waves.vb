@@ -13,7 +13,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
 #Region "Form Operation"
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Chart1.Series(4).Color = Color.White
         Chart1.Series(0).Color = Color.BlueViolet
         Chart1.Series(1).Color = Color.Red
@@ -135,7 +135,7 @@ Partial Public Class MainForm
         ' if1 starts at 1, so each toggle flips the sign of pulse 2 and inverts it.
         if1 = -1 * if1
     End Sub
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button1.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button1.Click
         Dim w As Integer = Me.Size.Height
         Dim thep As New Point
         Dim sign As Integer

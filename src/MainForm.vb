@@ -30,7 +30,7 @@ Partial Public Class MainForm
     Friend WithEvents Bottoml As System.Windows.Forms.Button
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents Change As System.Windows.Forms.Button
-    Friend WithEvents ClaerList As System.Windows.Forms.Button
+    Friend WithEvents ClearList As System.Windows.Forms.Button
     Friend WithEvents SelectedDelete As System.Windows.Forms.RadioButton
     Friend WithEvents AllDelete As System.Windows.Forms.RadioButton
     Friend WithEvents Labelcount As System.Windows.Forms.Label
@@ -47,9 +47,9 @@ Partial Public Class MainForm
     Friend WithEvents tb22 As System.Windows.Forms.TextBox
     Friend WithEvents tb24 As System.Windows.Forms.TextBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents removFlight As System.Windows.Forms.Button
-    Friend WithEvents addTlight As System.Windows.Forms.Button
-    Friend WithEvents SaveSesionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents removeLight As System.Windows.Forms.Button
+    Friend WithEvents addLight As System.Windows.Forms.Button
+    Friend WithEvents SaveSessionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Jonse2ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
     ''' The save and open dialogs are kept as fields, so their settings, such as the last file name,

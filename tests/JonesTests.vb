@@ -39,14 +39,14 @@ Public Class JonesTests
             ' A quarter-wave plate alone is diagonal: eigenvalues 1 and i, unit eigenvectors.
             form.AllDelete.Checked = True
             form.ListBox1.SelectedIndex = 0
-            form.ClaerList.PerformClick()
+            form.ClearList.PerformClick()
             Ui.Add(form, 1)
             Calculate(form, "1", "1")
             Assert.Equal("1 i", Shown(form.lam1_val, form.lam2_val))
             Assert.Equal("1 0 0 1", Shown(form.otl11, form.otl12, form.otl21, form.otl22))
             ' At 45 degrees the discriminant is -4, whose root is 2i.
             form.ListBox1.SelectedIndex = 0
-            form.ClaerList.PerformClick()
+            form.ClearList.PerformClick()
             Ui.Add(form, 1, form.T45)
             Calculate(form, "1", "1")
             Assert.Equal("1+i 1-i", Shown(form.lam1_val, form.lam2_val))
@@ -89,8 +89,8 @@ Public Class JonesTests
             form.AddToList.PerformClick()
             Calculate(form, "1", "0")
             Assert.Equal("0.71+0.71i", form.TM1.Text)
-            form.ComBoxPrisicon.Text = "3"
-            Assert.Equal("دقت=۳", form.ComBoxPrisicon.Text)
+            form.ComboBoxPrecision.Text = "3"
+            Assert.Equal("دقت=۳", form.ComboBoxPrecision.Text)
             Assert.Equal("0.707+0.707i", form.TM1.Text)
             Assert.Equal("0.707+0.707i", form.ot1.Text)
             form.TM1.Focus()

@@ -21,9 +21,9 @@ Public Class LightTests
         Using form As MainForm = Ui.StartJones()
             form.pli1.Text = "1"
             form.pli2.Text = "-i"
-            form.addTlight.PerformClick()
+            form.addLight.PerformClick()
             form.pli1.Text = "exp(2i)"
-            form.addTlight.PerformClick()
+            form.addLight.PerformClick()
         End Using
         Using form As New MainForm()
             form.Show()
@@ -36,11 +36,11 @@ Public Class LightTests
             ' Built-in lights stay; a removed light leaves the list and the file, and its number
             ' is not given again.
             form.Lights.SelectedIndex = 0
-            form.removFlight.PerformClick()
+            form.removeLight.PerformClick()
             form.Lights.SelectedIndex = 3
-            form.removFlight.PerformClick()
+            form.removeLight.PerformClick()
             Assert.Equal(4, form.Lights.Items.Count)
-            form.addTlight.PerformClick()
+            form.addLight.PerformClick()
             Dim lines() As String = IO.File.ReadAllLines("Lights.datW")
             Assert.Equal("9", lines(0))
             Assert.Equal(2, lines.Length - 1)

@@ -51,12 +51,12 @@ Public Class ListTests
             Dim rows As Object() = form.ListBox1.Items.Cast(Of Object)().ToArray()
             form.SFDialog1.FileName = IO.Path.GetFullPath("session.txt")
             Dim answered = Ui.Answer(True)
-            form.SaveSesionToolStripMenuItem.PerformClick()
+            form.SaveSessionToolStripMenuItem.PerformClick()
             Assert.True(answered())
 
             form.AllDelete.Checked = True
             form.ListBox1.SelectedIndex = 0
-            form.ClaerList.PerformClick()
+            form.ClearList.PerformClick()
             form.pli1.Text = ""
             form.pli2.Text = ""
             form.DrawWavesToolStripMenuItem.PerformClick()
@@ -79,7 +79,7 @@ Public Class ListTests
             Assert.True(answered())
             Assert.Equal("5", form.pli1.Text)
             answered = Ui.Answer(False)
-            form.SaveSesionToolStripMenuItem.PerformClick()
+            form.SaveSessionToolStripMenuItem.PerformClick()
             Assert.True(answered())
             Assert.Equal("1", IO.File.ReadAllLines("session.txt")(0))
         End Using

@@ -3,7 +3,6 @@ Partial Class MainForm
 
     Friend WithEvents DrawWavesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JonzMatrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LabelMater As System.Windows.Forms.Label
     Friend WithEvents tt_Help As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -85,14 +85,14 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Playbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayButton.Click
-        ' ipl must start as +1 or -1, since 0 never changes sign. A positive value means paused.
-        ' rd below 4 selects Timerw, otherwise Timerf.
-        ipl = ipl * -1
-        If ipl > 0 Then
+        ' playState must start as +1 or -1, since 0 never changes sign. A positive value means paused.
+        ' waveType below 4 selects Timerw, otherwise Timerf.
+        playState = playState * -1
+        If playState > 0 Then
             PlayButton.Image = ImageList1.Images(0)
-            If rd < 4 Then Timerw.Enabled = False Else Timerf.Enabled = False
+            If waveType < 4 Then Timerw.Enabled = False Else Timerf.Enabled = False
         Else
-            If rd < 4 Then Timerw.Enabled = True Else Timerf.Enabled = True
+            If waveType < 4 Then Timerw.Enabled = True Else Timerf.Enabled = True
             PlayButton.Image = ImageList1.Images(1)
         End If
     End Sub
@@ -100,14 +100,14 @@ Partial Public Class MainForm
 
     Private Sub PlayButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayButton.MouseDown
         ' MouseDown fires before Click, so Playbutton_Click sets the final image after this one.
-        ipl2 = ipl2 * -1
-        If ipl2 < 0 Then PlayButton.Image = ImageList1.Images(2) Else PlayButton.Image = ImageList1.Images(3)
+        pressState = pressState * -1
+        If pressState < 0 Then PlayButton.Image = ImageList1.Images(2) Else PlayButton.Image = ImageList1.Images(3)
     End Sub
 
     Private Sub AddToList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToList.Click
         Dim i As Integer
         Label_Empty.Visible = False
-        ' The placeholder is the label text rest() sets, meaning no element is chosen yet.
+        ' The placeholder is the label text resetElement() sets, meaning no element is chosen yet.
         If LabelMatter.Text <> "(ماده)" Then
             ' Adds NUDJZ1.Value identical rows, in the format Change_Click splits.
             For i = 1 To NUDJZ1.Value
@@ -117,8 +117,8 @@ Partial Public Class MainForm
             MsgBox(".لطفاً یک ماده انتخاب کنید" _
                    , MsgBoxStyle.Information, "اطلاعات")
         End If
-        vis(-1)
-        rest()
+        enableOptions(-1)
+        resetElement()
         listcount()
     End Sub
 
@@ -141,16 +141,16 @@ Partial Public Class MainForm
             Case 2
                 pli1.Text = "2" : pli2.Text = "i"
             Case Is > 2
-                Dim gar() As String = Split(Split(Lights.SelectedItem, "  ‎: ‏ ‎")(1), "‎,‏‎ ")
-                pli1.Text = gar(0)
-                pli2.Text = gar(1)
+                Dim entries() As String = Split(Split(Lights.SelectedItem, "  ‎: ‏ ‎")(1), "‎,‏‎ ")
+                pli1.Text = entries(0)
+                pli2.Text = entries(1)
         End Select
     End Sub
 
     Private Sub addLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addLight.Click
-        ' tt numbers the added lights, so that no number is given twice after a removal.
-        Lights.Items.Add(tt & ") نور  ‎: ‏ ‎" & pli1.Text & "‎,‏‎ " & pli2.Text)
-        tt += 1
+        ' lightNumber numbers the added lights, so that no number is given twice after a removal.
+        Lights.Items.Add(lightNumber & ") نور  ‎: ‏ ‎" & pli1.Text & "‎,‏‎ " & pli2.Text)
+        lightNumber += 1
         saveLights()
     End Sub
 
@@ -162,11 +162,11 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Writes Lights.datW as MainForm_Load reads it: tt, then one line per added light.
+    ''' Writes Lights.datW as MainForm_Load reads it: lightNumber, then one line per added light.
     ''' </summary>
     Private Sub saveLights()
         FileOpen(1, "Lights.datW", OpenMode.Output)
-        PrintLine(1, CStr(tt))
+        PrintLine(1, CStr(lightNumber))
         For i = 3 To Lights.Items.Count - 1
             PrintLine(1, Lights.Items(i))
         Next
@@ -191,16 +191,16 @@ Partial Public Class MainForm
         JonzMatrixToolStripMenuItem.Checked = True
         DrawWavesToolStripMenuItem.Checked = False
         Panel4.Visible = True
-        ' This goes through Playbutton_Click so ipl and the button image stay in step with the
+        ' This goes through Playbutton_Click so playState and the button image stay in step with the
         ' stopped timer.
-        If Timerw.Enabled Or TimerF.Enabled Then Playbutton_Click(JonzMatrixToolStripMenuItem, EventArgs.Empty)
+        If Timerw.Enabled Or Timerf.Enabled Then Playbutton_Click(JonzMatrixToolStripMenuItem, EventArgs.Empty)
     End Sub
 #End Region
 
     Private Sub Matters_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Matters.SelectedIndexChanged
         LabelMatter.Text = Matters.SelectedItem
-        vis(Matters.SelectedIndex)
-        ' The fixed entries are assigned after vis so they override whatever the radio handlers
+        enableOptions(Matters.SelectedIndex)
+        ' The fixed entries are assigned after enableOptions so they override whatever the radio handlers
         ' wrote.
         Select Case Matters.SelectedIndex
             Case 0
@@ -231,7 +231,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub rest()
+    Private Sub resetElement()
         Matters.Text = "یک ماده انتخاب کنید"
         LabelMatter.Text = "(ماده)"
         Matters.ForeColor = Color.DimGray
@@ -247,7 +247,7 @@ Partial Public Class MainForm
     ''' none. Resetting the radios and phases fires handlers that may rewrite in1..in4, so callers
     ''' set fixed entries afterwards.
     ''' </summary>
-    Private Sub vis(ByVal a As Integer)
+    Private Sub enableOptions(ByVal a As Integer)
         LW.Enabled = False
         L4W.Enabled = False
         CW.Enabled = False
@@ -282,17 +282,15 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Change.Click
-        Dim gar(4) As String
-        Dim garsh As String
-        Dim garsh2 As String
-        Dim gar2(2) As String
-        Dim i As Integer
-        ' apl flips sign on every press: one press loads the selected row for editing and locks
-        ' the list, the next writes the edit back. apl must be non-zero or it never changes.
-        apl = apl * -1
-        i = 0
+        Dim entries(4) As String
+        Dim row As String
+        Dim pattern As String
+        Dim parts(2) As String
+        ' editState flips sign on every press: one press loads the selected row for editing and locks
+        ' the list, the next writes the edit back. editState must be non-zero or it never changes.
+        editState = editState * -1
 
-        If apl > 0 Then
+        If editState > 0 Then
             Change.Text = "تغییر"
             ListBox1.Enabled = True
             AddToList.Enabled = True
@@ -311,7 +309,7 @@ Partial Public Class MainForm
             For j = 1 To NUDJZ1.Value
                 ListBox1.Items.Item((ListBox1.SelectedIndex) - 1 + j) = LabelMatter.Text + "  ‎: ‏ ‎" + in1.Text + "‎,‏‎ " + in2.Text + "‎,‏‎ " + in3.Text + "‎,‏‎ " + in4.Text
             Next
-            rest()
+            resetElement()
         Else
             Change.Text = "اعمال"
             Matters.Text = "تغییر ماده"
@@ -319,24 +317,24 @@ Partial Public Class MainForm
             ListBox1.Enabled = False
             AddToList.Enabled = False
             If ListBox1.SelectedIndex = -1 Then ListBox1.SelectedIndex = 0
-            garsh = ListBox1.SelectedItem
+            row = ListBox1.SelectedItem
             ' The separators must match those written by AddToList_Click and this method exactly,
-            ' invisible marks included, or gar2(1) does not exist.
-            gar2 = Split(garsh, "  ‎: ‏ ‎")
-            ' Setting the label fires LabelMatter_TextChanged, then vis, whose radio resets
+            ' invisible marks included, or parts(1) does not exist.
+            parts = Split(row, "  ‎: ‏ ‎")
+            ' Setting the label fires LabelMatter_TextChanged, then enableOptions, whose radio resets
             ' rewrite in1..in4. The stored values are assigned after it so they win.
-            LabelMatter.Text = gar2(0).TrimEnd(" "c)
-            gar = Split(gar2(1), "‎,‏‎ ")
-            in1.Text = gar(0)
-            in2.Text = gar(1)
-            in3.Text = gar(2)
-            in4.Text = gar(3)
+            LabelMatter.Text = parts(0).TrimEnd(" "c)
+            entries = Split(parts(1), "‎,‏‎ ")
+            in1.Text = entries(0)
+            in2.Text = entries(1)
+            in3.Text = entries(2)
+            in4.Text = entries(3)
             ' The option radios are rebuilt from the stored entries. For type 1, in1 & in2 of
             ' "1-1" means 45 degrees with the minus sign.
             Select Case LabelMatter.Text(0)
                 Case "1"
-                    garsh2 = in1.Text + in2.Text
-                    Select Case garsh2
+                    pattern = in1.Text + in2.Text
+                    Select Case pattern
                         Case "10"
                             OFOGHI.Checked = True
                         Case "00"
@@ -349,8 +347,8 @@ Partial Public Class MainForm
                             mn.Checked = True
                     End Select
                 Case "2"
-                    garsh2 = in1.Text + in4.Text + in2.Text
-                    Select Case garsh2
+                    pattern = in1.Text + in4.Text + in2.Text
+                    Select Case pattern
                         Case "1i0"
                             TOFOGHI.Checked = True
                         Case "1-i0"
@@ -363,19 +361,17 @@ Partial Public Class MainForm
                             mn.Checked = True
                     End Select
                 Case "4"
-                    Dim garsh3 As String
+                    Dim phase As String
                     ' Val reads only the leading number, so a character left after the two removed
                     ' ones is ignored. Example: "exp(0.7854i)" gives 0.7854 rad, which is 45
                     ' degrees.
-                    garsh3 = Split(gar(0), "exp(")(1)
-                    garsh = Math.Round((Val(garsh3.Remove(garsh3.Length - 2, 2)) * 180 / PI), 2)
-                    PhaseX.Value = garsh
-                    garsh3 = Split(gar(3), "exp(")(1)
-                    garsh = Math.Round((Val(garsh3.Remove(garsh3.Length - 2, 2)) * 180 / PI), 2)
-                    PhaseY.Value = garsh
+                    phase = Split(entries(0), "exp(")(1)
+                    PhaseX.Value = Math.Round((Val(phase.Remove(phase.Length - 2, 2)) * 180 / PI), 2)
+                    phase = Split(entries(3), "exp(")(1)
+                    PhaseY.Value = Math.Round((Val(phase.Remove(phase.Length - 2, 2)) * 180 / PI), 2)
                 Case "5"
-                    garsh2 = in1.Text + in2.Text
-                    Select Case garsh2
+                    pattern = in1.Text + in2.Text
+                    Select Case pattern
                         Case "1-i"
                             Rast.Checked = True
                         Case "1i"
@@ -387,7 +383,7 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Parses one matrix entry as either exp(phi i) or a real/imaginary pair; st must be non-empty,
-    ''' since st(0) is read first. On a failed parse it sets rais_Err to 1, turns pli1 or pli2 red
+    ''' since st(0) is read first. On a failed parse it sets raise_Err to 1, turns pli1 or pli2 red
     ''' and returns 0+0i.
     ''' </summary>
     Function stToCmplRX(ByVal st As String) As Complex
@@ -419,7 +415,7 @@ Partial Public Class MainForm
                 res.real = x1
                 res.image = y1
             Else
-                rais_Err = 1
+                raise_Err = 1
                 If st = pli1.Text Then
                     pli1.ForeColor = Color.Red
                 Else
@@ -428,7 +424,7 @@ Partial Public Class MainForm
 
             End If
         Else
-            Dim garsh As String
+            Dim imagText As String
             Dim real_img_reg As New System.Text.RegularExpressions.Regex( _
        "^(?:(?<real_part>[ ]*[+|-]?[ ]*[\d]*[.]?[\d]*(?:[e|E]?[+|-]?[\d]+)?\b(?!i)\b)?(?<imag_part>[ ]*[+|-]?[ ]*[\d]*[.]?[\d]*(?:[\d][e|E]?[+|-]?[\d]+)?i)?$)", RegularExpressions.RegexOptions.IgnoreCase)
             ' On a match, x(1) is the real group and x(2) the imaginary group. Example: "3-2i"
@@ -440,9 +436,9 @@ Partial Public Class MainForm
                 ' number. Joining it to x(2) and dropping the final i reads the whole text as a
                 ' pure imaginary value.
                 If (x(1).EndsWith("-") Or x(1).EndsWith("+") Or x(1).EndsWith(".") Or x(1).EndsWith("i")) Then
-                    garsh = x(1) + x(2)
+                    imagText = x(1) + x(2)
                     res.real = 0
-                    res.image = Val(garsh.Substring(0, garsh.Length - 1))
+                    res.image = Val(imagText.Substring(0, imagText.Length - 1))
                     ' Val cannot read a lone i, so "i", "+i" and "-i" become 1, +1 and -1.
                     If x(1) = "i" Or x(1) = "+i" Or x(1) = "-i" Then res.image = Val(x(1).Replace("i", "1"))
                     Return res
@@ -451,7 +447,7 @@ Partial Public Class MainForm
                 If x(2) <> "" Then res.image = Val(x(2).Substring(0, x(2).Length - 1))
                 If x(2) = "i" Or x(2) = "+i" Or x(2) = "-i" Then res.image = Val(x(2).Replace("i", "1"))
             Else
-                rais_Err = 1
+                raise_Err = 1
                 If st = pli1.Text Then
                     pli1.ForeColor = Color.Red
                 Else
@@ -468,7 +464,6 @@ Partial Public Class MainForm
     ''' {1,0,0,i} applied to {a,b} gives {a, i*b}.
     ''' </summary>
     Private Function mulMtrxV(ByVal mtx1 As Object, ByVal mtx2 As Object)
-        Dim zero As New Complex(0, 0)
         Return {mtx1(0) * mtx2(0) + mtx1(1) * mtx2(1),
                 mtx1(2) * mtx2(0) + mtx1(3) * mtx2(1)}
     End Function
@@ -476,7 +471,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Returns False if any entry equals zero. An empty list gives True.
     ''' </summary>
-    Private Function all(ByVal ParamArray mtx() As Object) As Boolean
+    Private Function allNonZero(ByVal ParamArray mtx() As Object) As Boolean
         Dim zero As New Complex(0, 0)
         For i = 0 To mtx.Length - 1
             If mtx(i) = zero Then
@@ -488,7 +483,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Returns True only when every entry is zero. An empty list gives True.
     ''' </summary>
-    Private Function alln(ByVal ParamArray mtx() As Complex) As Boolean
+    Private Function allZero(ByVal ParamArray mtx() As Complex) As Boolean
         Dim zero As New Complex(0, 0)
         For i = 0 To mtx.Length - 1
             If mtx(i) <> zero Then
@@ -506,33 +501,33 @@ Partial Public Class MainForm
     Private Sub Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculate.Click
         Dim zero As New Complex(0, 0), one As New Complex(1, 0)
         Dim light() As Complex = {zero, zero}
-        rais_Err = 0
-        If pli1.Text = "" Then rais_Err = 1 : pli1.ForeColor = Color.Red
-        If pli2.Text = "" Then rais_Err = 1 : pli2.ForeColor = Color.Red
-        If rais_Err = 0 Then light = {stToCmplRX(pli1.Text), stToCmplRX(pli2.Text)}
-        If rais_Err = 1 Then
+        raise_Err = 0
+        If pli1.Text = "" Then raise_Err = 1 : pli1.ForeColor = Color.Red
+        If pli2.Text = "" Then raise_Err = 1 : pli2.ForeColor = Color.Red
+        If raise_Err = 0 Then light = {stToCmplRX(pli1.Text), stToCmplRX(pli2.Text)}
+        If raise_Err = 1 Then
             MsgBox(".نور ورودی را درست وارد کنید", MsgBoxStyle.Exclamation, "خطا")
             Exit Sub
         End If
         Dim m() As Complex = {one, zero, zero, one}
         For Each row As String In ListBox1.Items
             ' Each row is split as Change_Click splits it.
-            Dim gar() As String = Split(Split(row, "  ‎: ‏ ‎")(1), "‎,‏‎ ")
-            Dim el() As Complex = {stToCmplRX(gar(0)), stToCmplRX(gar(1)), stToCmplRX(gar(2)), stToCmplRX(gar(3))}
+            Dim entries() As String = Split(Split(row, "  ‎: ‏ ‎")(1), "‎,‏‎ ")
+            Dim el() As Complex = {stToCmplRX(entries(0)), stToCmplRX(entries(1)), stToCmplRX(entries(2)), stToCmplRX(entries(3))}
             Dim col1 = mulMtrxV(el, {m(0), m(2)}), col2 = mulMtrxV(el, {m(1), m(3)})
             m = {col1(0), col2(0), col1(1), col2(1)}
         Next
         ' The eigenvalues are the roots of x^2 - trace*x + det. With both off-diagonal entries zero
         ' they are the diagonal entries, and the unit vectors are the eigenvectors.
         Dim v1() As Complex = {one, zero}, v2() As Complex = {zero, one}
-        If alln(m(1), m(2)) Then
+        If allZero(m(1), m(2)) Then
             lam1 = m(0) : lam2 = m(3)
         Else
             Dim trace As Complex = m(0) + m(3), two As New Complex(2, 0)
             Dim root As Complex = (trace * trace - New Complex(4, 0) * (m(0) * m(3) - m(1) * m(2))).sqrt()
             lam1 = (trace + root) / two
             lam2 = (trace - root) / two
-            If all(m(1)) Then
+            If allNonZero(m(1)) Then
                 v1 = {m(1), lam1 - m(0)} : v2 = {m(1), lam2 - m(0)}
             Else
                 v1 = {lam1 - m(3), m(2)} : v2 = {lam2 - m(3), m(2)}
@@ -556,7 +551,7 @@ Partial Public Class MainForm
 
     Private Sub showResults()
         For Each box As Control In results()
-            If TypeOf box.Tag Is Complex Then box.Text = box.Tag.display(delicacy)
+            If TypeOf box.Tag Is Complex Then box.Text = box.Tag.display(precision)
         Next
     End Sub
 
@@ -564,8 +559,8 @@ Partial Public Class MainForm
         ' The box then shows the choice as at start, which is not one of the items, so it is not
         ' read back as a new choice.
         If Not ComboBoxPrecision.Items.Contains(ComboBoxPrecision.Text) Then Exit Sub
-        delicacy = Val(ComboBoxPrecision.Text)
-        ComboBoxPrecision.Text = "دقت=" & ChrW(&H6F0 + delicacy)
+        precision = Val(ComboBoxPrecision.Text)
+        ComboBoxPrecision.Text = "دقت=" & ChrW(&H6F0 + precision)
         showResults()
     End Sub
 
@@ -681,11 +676,9 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
-        Dim dr As String
         ' The path is resolved against the current working directory, which may differ from the
         ' program folder.
-        dr = Path.GetFullPath("Waves_Help.PDF")
-        Process.Start(dr)
+        Process.Start(Path.GetFullPath("Waves_Help.PDF"))
     End Sub
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         If AboutBox1.Visible = False Then AboutBox1.ShowDialog()
@@ -778,22 +771,22 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Phase_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PhaseX.ValueChanged, PhaseY.ValueChanged
-        Dim garsh As Object
+        Dim radians As Object
         ' Degrees become radians rounded to four places, e.g. 45 becomes 0.7854.
-        garsh = Math.Round(((sender.Value) * PI / 180), 4)
+        radians = Math.Round(((sender.Value) * PI / 180), 4)
         If sender.Equals(PhaseX) Then
             ' A "/" decimal separator is turned into "." because Val and the exp pattern read only
             ' ".".
-            in1.Text = String.Format("exp({0}i)", garsh).Replace("/", ".")
+            in1.Text = String.Format("exp({0}i)", radians).Replace("/", ".")
         ElseIf sender.Equals(PhaseY) Then
-            in4.Text = String.Format("exp({0}i)‎", garsh).Replace("/", ".")
+            in4.Text = String.Format("exp({0}i)‎", radians).Replace("/", ".")
         End If
     End Sub
 
     Private Sub LabelMatter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelMatter.TextChanged
         ' The first character of the label is the element type, 1 to 5. The placeholder starts
-        ' with "(", which Val reads as 0, so vis(-1) disables every group.
-        vis(Val(LabelMatter.Text(0)) - 1)
+        ' with "(", which Val reads as 0, so enableOptions(-1) disables every group.
+        enableOptions(Val(LabelMatter.Text(0)) - 1)
     End Sub
 
 End Class

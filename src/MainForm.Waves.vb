@@ -20,22 +20,22 @@ Partial Public Class MainForm
         Chart1.Series(2).Color = Color.Red
         Matters.ForeColor = Color.DimGray
         Lights.ForeColor = Color.DimGray
-        if1 = 1
-        rd = 1
-        ipl = 1
-        ipl2 = 1
-        apl = 1
-        rais_Err = 0
+        pulse2Sign = 1
+        waveType = 1
+        playState = 1
+        pressState = 1
+        editState = 1
+        raise_Err = 0
         Me.Location = New Point(Me.Location.X, Me.Location.Y - 30)
-        delicacy = 2
-        tt = 6
+        precision = 2
+        lightNumber = 6
         Try
-            ' The first line of Lights.datW is tt. Every later line is one entry in the Lights
+            ' The first line of Lights.datW is lightNumber. Every later line is one entry in the Lights
             ' list.
             FileOpen(1, "Lights.datW", OpenMode.Input)
             Try
                 ' A read error leaves whatever was loaded so far, and the form keeps loading.
-                tt = Val(LineInput(1))
+                lightNumber = Val(LineInput(1))
                 Do Until EOF(1)
                     Lights.Items.Add(LineInput(1))
                 Loop
@@ -43,7 +43,7 @@ Partial Public Class MainForm
             End Try
         Catch ex As Exception
             ' If the file cannot be opened, it is created with "6" as its first line, which
-            ' matches tt's default. FileClose(1) then closes whichever handle was opened.
+            ' matches lightNumber's default. FileClose(1) then closes whichever handle was opened.
             FileOpen(1, "Lights.datW", OpenMode.Append)
             PrintLine(1, "6")
         End Try
@@ -52,7 +52,7 @@ Partial Public Class MainForm
 #End Region
 #Region "Chart Operation"
     Private Sub StepDraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StepDraw.Click
-        If rd = 4 Then
+        If waveType = 4 Then
             Timerf_Tick(StepDraw, System.EventArgs.Empty)
         Else
             Timerw_Tick(StepDraw, System.EventArgs.Empty)
@@ -63,14 +63,14 @@ Partial Public Class MainForm
         Chart1.Series(1).Points.Clear()
         Chart1.Series(2).Points.Clear()
         Dim t As Double = NUD1.Value
-        ' Reaching t = 1000 while Timerw runs calls Playbutton_Click once. A manual step at 1000
+        ' Reaching t = NUD1.Maximum while Timerw runs calls Playbutton_Click once. A manual step there
         ' does not, because the timer is off.
-        If t = 1000 And Timerw.Enabled Then
+        If t = NUD1.Maximum And Timerw.Enabled Then
             Playbutton_Click(Timerw, System.EventArgs.Empty)
         End If
         Chart1.Titles(0).Text = "Time= " & t
         Dim dl, dA As Double
-        Select Case rd
+        Select Case waveType
             Case 1
                 ' TrackBar1 sets the sample spacing in degrees. A step of 1 gives 721 points from
                 ' -360 to 360.
@@ -80,41 +80,41 @@ Partial Public Class MainForm
                     ' the plotted x is in radians. Pulse 1 peaks at w = 5 + t*Speed1 and moves
                     ' right. Pulse 2 peaks at w = 45 - t*speed2 and moves left. NUD2 sets the
                     ' width of both. For example, at t = 0 and w = 5, pulse 1 equals Domain1.
-                    dA = (Domain1.Value * E ^ (-(w - t * Speed1.Value - 5) ^ 2 / NUD2.Value)) + ((if1 * Domain2.Value) * E ^ (-(w + t * speed2.Value - 45) ^ 2 / NUD2.Value))
+                    dA = (Domain1.Value * E ^ (-(w - t * Speed1.Value - 5) ^ 2 / NUD2.Value)) + ((pulse2Sign * Domain2.Value) * E ^ (-(w + t * speed2.Value - 45) ^ 2 / NUD2.Value))
                     Chart1.Series(0).Points.AddXY(dl, dA)
                 Next w
             Case 2
-                Dim i1b, i1g, i2b, i2g, y1, y2 As Double
-                i1g = kn.Value
-                i1b = wn.Value
-                i2g = dkn.Value
-                i2b = dwn.Value
+                Dim w0, k0, beat_w, beat_k, y1, y2 As Double
+                k0 = kn.Value
+                w0 = wn.Value
+                beat_k = dkn.Value
+                beat_w = dwn.Value
                 For i As Integer = -360 To 360 Step TrackBar1.Value
                     dl = i * PI / 180.0
                     ' y1 is the beat envelope 2*sin(dw*t/2 - dk*x/2). Series 1 and 2 draw it as
                     ' -y1 and +y1 around the carrier.
-                    y1 = 2 * Sin(i2b * t / 2 - dl * i2g / 2)
-                    y2 = y1 * Cos(i1g * dl - i1b * t)
+                    y1 = 2 * Sin(beat_w * t / 2 - dl * beat_k / 2)
+                    y2 = y1 * Cos(k0 * dl - w0 * t)
                     Chart1.Series(0).Points.AddXY(dl, y2)
                     Chart1.Series(1).Points.AddXY(dl, -1 * y1)
                     Chart1.Series(2).Points.AddXY(dl, y1)
                 Next
             Case 3
-                Dim delta_k, delta_w, w1, w1b, k0, w0, Domain As Double
+                Dim delta_k, delta_w, group_k, group_w, k0, w0, Domain As Double
                 delta_k = beta.Value
                 delta_w = alpha.Value
                 k0 = k.Value
                 w0 = w.Value
-                w1 = dk.Value
-                w1b = dw.Value
+                group_k = dk.Value
+                group_w = dw.Value
                 For i As Integer = -360 To 360 Step TrackBar1.Value
                     dl = i * PI / 180.0
-                    ' tmp grows with t squared, so the amplitude PI*Sqrt(1/tmp) falls over time
-                    ' while the exponent, divided by tmp, widens the packet. At t = 0 the
+                    ' spread grows with t squared, so the amplitude PI*Sqrt(1/spread) falls over time
+                    ' while the exponent, divided by spread, widens the packet. At t = 0 the
                     ' amplitude is PI/|alpha|.
-                    tmp = delta_w ^ 2 + delta_k ^ 2 * t ^ 2
+                    spread = delta_w ^ 2 + delta_k ^ 2 * t ^ 2
                     ' The packet centre moves at dw/dk, so dk must not be zero.
-                    Domain = PI * Sqrt(1 / tmp) * E ^ (delta_w * (dl - w1b / w1 * t) ^ 2 / (-2 * tmp))
+                    Domain = PI * Sqrt(1 / spread) * E ^ (delta_w * (dl - group_w / group_k * t) ^ 2 / (-2 * spread))
                     dA = Domain * Cos(k0 * dl - w0 * t)
                     Chart1.Series(0).Points.AddXY(dl, dA)
                     ' Envelope points are added only where |Domain| > 0.01, so the ±envelope lines
@@ -130,14 +130,13 @@ Partial Public Class MainForm
         If NUD1.Value < NUD1.Maximum Then NUD1.Value += 0.1
     End Sub
 #End Region
-#Region "Gemetry Operation"
+#Region "Geometry Operation"
     Private Sub CB2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB2.CheckedChanged
-        ' if1 starts at 1, so each toggle flips the sign of pulse 2 and inverts it.
-        if1 = -1 * if1
+        ' pulse2Sign starts at 1, so each toggle flips the sign of pulse 2 and inverts it.
+        pulse2Sign = -1 * pulse2Sign
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button1.Click
-        Dim w As Integer = Me.Size.Height
-        Dim thep As New Point
+        Dim startHeight As Integer = Me.Size.Height
         Dim sign As Integer
         If Button2.Text = "Simple" Then
             Button2.Text = "Advance"
@@ -158,7 +157,7 @@ Partial Public Class MainForm
         ' Height changes 2 pixels at a time until it differs from the start by exactly 166, which
         ' is 83 steps. A form that cannot take the next height (maximized, or at its size limit)
         ' stops where it is.
-        Do Until Math.Abs(y - w) = 166
+        Do Until Math.Abs(y - startHeight) = 166
             y = Me.Size.Height + sign * 2
             Me.Size = New Size(Me.Size.Width, y)
             If Me.Size.Height <> y Then Exit Do
@@ -192,15 +191,15 @@ Partial Public Class MainForm
         ' The Checked state is not tested, so a button that is being unchecked also runs its own
         ' branch. TrackBar1 resets to a default step for each mode.
         If sender.Equals(RB1) Then
-            TabControl1.SelectedIndex = 0 : rd = 1 : TrackBar1.Value = 1
+            TabControl1.SelectedIndex = 0 : waveType = 1 : TrackBar1.Value = 1
         ElseIf sender.Equals(RadioButton1) Then
-            TabControl1.SelectedIndex = 1 : rd = 2 : TrackBar1.Value = 3
+            TabControl1.SelectedIndex = 1 : waveType = 2 : TrackBar1.Value = 3
         ElseIf sender.Equals(Rb2) Then
-            TabControl1.SelectedIndex = 2 : rd = 3 : TrackBar1.Value = 2
+            TabControl1.SelectedIndex = 2 : waveType = 3 : TrackBar1.Value = 2
         ElseIf sender.Equals(RadioButton2) Then
-            TabControl1.SelectedIndex = 3 : rd = 4
+            TabControl1.SelectedIndex = 3 : waveType = 4
         End If
-        Fo()
+        showWaveType()
     End Sub
     Private Sub ND1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ND1.ValueChanged, ND2.ValueChanged, ND3.ValueChanged, ND4.ValueChanged
         Chart1.Series(4).Points.Clear()
@@ -209,8 +208,8 @@ Partial Public Class MainForm
         Chart1.Series(4).Points.AddXY(ND1.Value - 0.01, 1.2)
         Chart1.Series(4).Points.AddXY(-0.5, ND3.Value - 0.01)
     End Sub
-    Private Sub Fo()
-        Select Case rd
+    Private Sub showWaveType()
+        Select Case waveType
             Case 1, 2, 3
                 Chart1.Series(3).Points.Clear()
                 NUD1.Visible = True
@@ -219,9 +218,9 @@ Partial Public Class MainForm
                 Chart1.Titles(1).Visible = False
                 nudf.Visible = False
                 lf.Visible = False
-                ' ife records that the Fourier view was shown, so Timerw is stopped only on the
+                ' fourierShown records that the Fourier view was shown, so Timerw is stopped only on the
                 ' first switch back.
-                If ife = 1 Then Timerw.Enabled = False : ife = 0
+                If fourierShown = 1 Then Timerw.Enabled = False : fourierShown = 0
             Case 4
                 Chart1.Series(0).Points.Clear()
                 Chart1.Series(1).Points.Clear()
@@ -232,9 +231,9 @@ Partial Public Class MainForm
                 Chart1.Titles(1).Visible = True
                 nudf.Visible = True
                 lf.Visible = True
-                ife = 1
-                ' A negative ipl calls Playbutton_Click and flips the sign of ipl2.
-                If ipl < 0 Then Playbutton_Click(GroupBox1, System.EventArgs.Empty) : ipl2 *= -1
+                fourierShown = 1
+                ' A negative playState calls Playbutton_Click and flips the sign of pressState.
+                If playState < 0 Then Playbutton_Click(GroupBox1, System.EventArgs.Empty) : pressState *= -1
         End Select
     End Sub
     Private Sub Timerf_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerf.Tick
@@ -251,13 +250,13 @@ Partial Public Class MainForm
                 For t = 0 To h Step 1
                     ' t runs from 0 to h inclusive, so h+1 odd harmonics are summed. With h = 0,
                     ' ys = 4/PI*sin x, about 1.273*sin x.
-                    s += (1 / (2 * t + 1)) * Sin((2 * t + 1) * x1)
+                    sum += (1 / (2 * t + 1)) * Sin((2 * t + 1) * x1)
                 Next
-                ys = s * 4.0 / PI
+                ys = sum * 4.0 / PI
                 Chart1.Series(3).Points.AddXY(x1, ys)
-                ' s is not local, so it must go back to 0 after every x. Otherwise the next point
+                ' sum is not local, so it must go back to 0 after every x. Otherwise the next point
                 ' would start from the previous sum.
-                s = 0
+                sum = 0
             Next
         ElseIf rf2.Checked Then
             For dl_y = -360 To 360 Step 1
@@ -265,16 +264,16 @@ Partial Public Class MainForm
                 For j = 0 To h Step 1
                     ' j + 1 runs from 1 to h+1, alternating sign. This is the partial sum of a
                     ' sawtooth, scaled by -6/PI.
-                    s += ((-1) ^ (j + 1) / (j + 1)) * Sin((j + 1) * x1)
+                    sum += ((-1) ^ (j + 1) / (j + 1)) * Sin((j + 1) * x1)
                 Next
-                ys = -6 / PI * s
+                ys = -6 / PI * sum
                 Chart1.Series(3).Points.AddXY(x1, ys)
-                s = 0
+                sum = 0
             Next
         End If
         ' Each tick adds one term. Per-tick work is 721*(h+1) sine calls, so frames slow down as h
         ' grows.
-        If h < 100000 Then
+        If h < nudf.Maximum Then
             nudf.Value = h + 1
         End If
     End Sub

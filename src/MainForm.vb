@@ -71,17 +71,17 @@ Partial Public Class MainForm
     ''' Fields declared with Dim at class level are Private. Numeric fields start at 0 for every new
     ''' form instance until code assigns them.
     ''' </summary>
-    Dim s, tmp As Double
-    Dim if1, rd, l, px, py As Integer
+    Dim sum, spread As Double
+    Dim pulse2Sign, waveType, px, py As Integer
     Dim d_r As Integer
     Dim d_i As Integer
-    Dim ipl As Integer
-    Dim ipl2 As Integer
-    Dim ife As Integer
-    Dim apl As Integer
-    Dim rais_Err As Integer
-    Dim delicacy As Integer
-    Dim tt As Integer
+    Dim playState As Integer
+    Dim pressState As Integer
+    Dim fourierShown As Integer
+    Dim editState As Integer
+    Dim raise_Err As Integer
+    Dim precision As Integer
+    Dim lightNumber As Integer
     ''' <summary>
     ''' Field initializers run before the constructor body, so lam1 and lam2 exist before
     ''' InitializeComponent runs and before any event handler can read them. Each form instance gets

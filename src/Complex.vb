@@ -12,7 +12,7 @@ Public Class Complex
         End Set
     End Property
 
-    Public Property image As Double
+    Public Property imaginary As Double
         Get
             Return i
         End Get
@@ -22,10 +22,10 @@ Public Class Complex
     End Property
 
     ''' <summary>
-    ''' round = -1 skips rounding; two = True puts the sign of the imaginary part on a new line.
+    ''' round = -1 skips rounding; twoLines = True puts the sign of the imaginary part on a new line.
     ''' Example: (3, -2) gives "3-2i", (0, 1) gives "i".
     ''' </summary>
-    Public Function display(Optional ByVal round As Integer = 2, Optional ByVal two As Boolean = False)
+    Public Function display(Optional ByVal round As Integer = 2, Optional ByVal twoLines As Boolean = False)
         Dim reslt As String = ""
         Dim str(3) As String
         Dim i%, RI#, II#
@@ -39,10 +39,10 @@ Public Class Complex
 
         If (round <> -1) Then
             RI = Math.Round(Me.real, round)
-            II = Math.Round(Me.image, round)
+            II = Math.Round(Me.imaginary, round)
         Else
             RI = Me.real
-            II = Me.image
+            II = Me.imaginary
         End If
 
 
@@ -50,12 +50,12 @@ Public Class Complex
 
 
         If (II <> 0) Then
-            If (II > 0 And RI <> 0 And two = True) Then
+            If (II > 0 And RI <> 0 And twoLines = True) Then
                 str(1) = vbCrLf & "+"
             ElseIf (II > 0 And RI <> 0) Then
                 str(1) = "+"
             End If
-            If (two = True And II < 0) Then
+            If (twoLines = True And II < 0) Then
                 str(2) = vbCrLf & CStr(II)
             Else
                 str(2) = CStr(II)
@@ -71,7 +71,7 @@ Public Class Complex
                 str(1) = ""
             ElseIf (II = -1) Then
                 str(1) = "-"
-                If (two = True) Then str(1) = vbCrLf & "-"
+                If (twoLines = True) Then str(1) = vbCrLf & "-"
             End If
         End If
 
@@ -91,11 +91,9 @@ Public Class Complex
     End Function
 
     Public Function phi() As Double
-        Dim l_phi#
         ' Atan keeps the angle between -pi/2 and pi/2, so radial comes out negative exactly when
         ' the real part is negative.
-        l_phi = Math.Atan(Me.image / Me.real)
-        Return l_phi
+        Return Math.Atan(Me.imaginary / Me.real)
     End Function
 
     Public Function radial() As Double
@@ -103,26 +101,23 @@ Public Class Complex
         If (Me.real <> 0) Then
             r = Me.real / Math.Cos(Me.phi)
         Else
-            r = Me.image / Math.Sin(Me.phi)
+            r = Me.imaginary / Math.Sin(Me.phi)
         End If
         Return r
     End Function
 
     Function rec(ByVal ra As Double, ByVal ph As Double) As Complex
-        Dim lrec As New Complex(0, 0)
-        lrec.real = ra * Math.Cos(ph)
-        lrec.image = ra * Math.Sin(ph)
-        Return lrec
+        Return New Complex(ra * Math.Cos(ph), ra * Math.Sin(ph))
     End Function
 
     Public Function sqrt() As Complex
         ' sqrt(z) = i*sqrt(-z), so a negative real part is flipped first, in a copy z that leaves
         ' this value as it was, and the root is turned by i. Example: -4 gives ra = 2, ph = 0,
         ' result 2i.
-        Dim n As New Complex(0, 0), sign As Boolean = False, z As New Complex(Me.real, Me.image)
+        Dim n As New Complex(0, 0), sign As Boolean = False, z As New Complex(Me.real, Me.imaginary)
         If Me.real < 0 Then
             z.real = z.real * -1
-            z.image = z.image * -1
+            z.imaginary = z.imaginary * -1
             sign = True
         ElseIf Me = n Then
             Return n
@@ -131,35 +126,29 @@ Public Class Complex
         ph = z.phi / 2
         ra = Math.Sqrt(z.radial)
         If (sign) Then
-            n.image = ra * Math.Cos(ph)
+            n.imaginary = ra * Math.Cos(ph)
             n.real = -1 * ra * Math.Sin(ph)
         Else
             n.real = ra * Math.Cos(ph)
-            n.image = ra * Math.Sin(ph)
+            n.imaginary = ra * Math.Sin(ph)
         End If
         Return n
     End Function
 
     Public Function conjugate() As Complex
-        Dim l_conjugate As New Complex(0, 0)
-        l_conjugate.real = Me.real
-        l_conjugate.image = Me.image * -1
-        Return l_conjugate
+        Return New Complex(Me.real, Me.imaginary * -1)
     End Function
 
     ''' <summary>
     ''' Returns a new value; this instance keeps its unrounded parts.
     ''' </summary>
     Function round(Optional ByVal rnd As Integer = 2) As Complex
-        Dim l_conjugate As New Complex(0, 0)
-        l_conjugate.real = Math.Round(r, rnd)
-        l_conjugate.image = Math.Round(i, rnd)
-        Return l_conjugate
+        Return New Complex(Math.Round(r, rnd), Math.Round(i, rnd))
     End Function
 
     Sub New(ByVal r As Double, ByVal i As Double)
         Me.real = r
-        Me.image = i
+        Me.imaginary = i
     End Sub
 
     Public Shared Operator +(ByVal x As Complex, ByVal y As Complex) As Complex
@@ -193,7 +182,7 @@ Public Class Complex
         zbar = y.conjugate
         mod2 = (y * zbar).real
         res.real = x.real / mod2
-        res.image = x.image / mod2
+        res.imaginary = x.imaginary / mod2
         res *= zbar
         Return res
     End Operator
@@ -202,7 +191,7 @@ Public Class Complex
     ''' Exact Double comparison, so values that differ only by rounding error are unequal.
     ''' </summary>
     Public Shared Operator =(ByVal x As Complex, ByVal y As Complex) As Boolean
-        If x.real = y.real And x.image = y.image Then Return True
+        If x.real = y.real And x.imaginary = y.imaginary Then Return True
         Return False
     End Operator
 

@@ -413,7 +413,7 @@ Partial Public Class MainForm
                 phi = Val(exp(1))
                 Dim x1 = Cos(phi), y1 = Sin(phi)
                 res.real = x1
-                res.image = y1
+                res.imaginary = y1
             Else
                 raise_Err = 1
                 If st = pli1.Text Then
@@ -438,14 +438,14 @@ Partial Public Class MainForm
                 If (x(1).EndsWith("-") Or x(1).EndsWith("+") Or x(1).EndsWith(".") Or x(1).EndsWith("i")) Then
                     imagText = x(1) + x(2)
                     res.real = 0
-                    res.image = Val(imagText.Substring(0, imagText.Length - 1))
+                    res.imaginary = Val(imagText.Substring(0, imagText.Length - 1))
                     ' Val cannot read a lone i, so "i", "+i" and "-i" become 1, +1 and -1.
-                    If x(1) = "i" Or x(1) = "+i" Or x(1) = "-i" Then res.image = Val(x(1).Replace("i", "1"))
+                    If x(1) = "i" Or x(1) = "+i" Or x(1) = "-i" Then res.imaginary = Val(x(1).Replace("i", "1"))
                     Return res
                 End If
                 res.real = Val(x(1))
-                If x(2) <> "" Then res.image = Val(x(2).Substring(0, x(2).Length - 1))
-                If x(2) = "i" Or x(2) = "+i" Or x(2) = "-i" Then res.image = Val(x(2).Replace("i", "1"))
+                If x(2) <> "" Then res.imaginary = Val(x(2).Substring(0, x(2).Length - 1))
+                If x(2) = "i" Or x(2) = "+i" Or x(2) = "-i" Then res.imaginary = Val(x(2).Replace("i", "1"))
             Else
                 raise_Err = 1
                 If st = pli1.Text Then
